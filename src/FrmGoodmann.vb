@@ -327,7 +327,7 @@ Public Class FrmGoodmann
         Dim CoeffCq, CoeffCd, CoeffCs, CoeffCc, Coeffkf As Single
         Dim CoeffRed, SLimFatica, SRottura, SSnerv As Single
         Dim TFlessRotData, TTorsAlterData As Single
-        Dim TFlessRotRidData As Single
+        Dim TFlessRottRidData As Single
         Dim TensMedd, TensMaxd, TFlessRottCompData, TtorsAlternComp As Single
         Dim GradSicurezza, TensMedE, TensMaxE, TFlessRottRidDataE As Single
         Dim TFlessRottDataE, TTorsAlterRidDataE, SFlessRotRidDataE, TorsAlterRidDataE As Single

@@ -2,8 +2,8 @@ Public Class FrmScegliMateriale
 
     Friend DataBaseMateriali As String = ""
     Friend StringaConDatiMateriali As String = ""
-    Friend CnDatiMateriali As New OleDb.OleDbConnection
-    Friend DaDatiMateriali As New OleDb.OleDbDataAdapter, DaNomiMateriali As New OleDb.OleDbDataAdapter
+    Friend CnDatiMateriali As OleDb.OleDbConnection
+    Friend DaDatiMateriali As OleDb.OleDbDataAdapter, DaNomiMateriali As OleDb.OleDbDataAdapter
 
     Private Sub DBGMateriale_KeyDown(ByVal KeyCode As Integer, _
                                      ByVal Shift As Integer)
