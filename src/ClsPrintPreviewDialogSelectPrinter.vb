@@ -1,9 +1,10 @@
 ' The program's print preview: it shows the document and, in a bar of its own, lets the user pick
-' the printer that the preview's print button then prints on.
+' the printer and print on it (Mono's own print button does not print).
 Public Class ClsPrintPreviewDialogSelectPrinter
     Inherits PrintPreviewDialog
 
     Friend WithEvents CmbStampanti As New ComboBox
+    Friend WithEvents CmdStampa As New Button With {.Text = "Stampa"}
 
     Public Sub New()
         Dim PnlStampante As New Panel
@@ -11,9 +12,13 @@ Public Class ClsPrintPreviewDialogSelectPrinter
         PnlStampante.Height = 32
         PnlStampante.Controls.Add(New Label With {.Text = "Stampante", .Location = New Point(8, 8), .AutoSize = True})
         CmbStampanti.DropDownStyle = ComboBoxStyle.DropDownList
-        CmbStampanti.SetBounds(90, 4, 320, 24)
+        CmbStampanti.SetBounds(90, 4, 200, 24)
         PnlStampante.Controls.Add(CmbStampanti)
+        CmdStampa.SetBounds(300, 3, 90, 26)
+        PnlStampante.Controls.Add(CmdStampa)
         Me.Controls.Add(PnlStampante)
+        ' Mono sizes its preview control over the whole client area, so the bar stays in front.
+        PnlStampante.BringToFront()
     End Sub
 
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
@@ -29,5 +34,11 @@ Public Class ClsPrintPreviewDialogSelectPrinter
         If Me.Document IsNot Nothing AndAlso CmbStampanti.SelectedItem IsNot Nothing Then
             Me.Document.PrinterSettings.PrinterName = CStr(CmbStampanti.SelectedItem)
         End If
+    End Sub
+
+    Private Sub CmdStampa_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CmdStampa.Click
+        ' The preview leaves its own controller on the document, which would print to the preview again.
+        Me.Document.PrintController = New Drawing.Printing.StandardPrintController
+        Me.Document.Print()
     End Sub
 End Class

@@ -4,7 +4,7 @@
 # a PDF (cups-pdf puts it in /var/spool/cups-pdf/ANONYMOUS, or ~/PDF for a logged-in user).
 set -e
 need=""
-for p in cups cups-pdf; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done
+for p in cups printer-driver-cups-pdf; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done
 if [ -n "$need" ]; then apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need; fi
 pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
 for i in $(seq 40); do lpstat -r >/dev/null 2>&1 && break; sleep 0.25; done
