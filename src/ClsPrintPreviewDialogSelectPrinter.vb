@@ -38,7 +38,20 @@ Public Class ClsPrintPreviewDialogSelectPrinter
 
     Private Sub CmdStampa_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CmdStampa.Click
         ' The preview leaves its own controller on the document, which would print to the preview again.
-        Me.Document.PrintController = New Drawing.Printing.StandardPrintController
+        Me.Document.PrintController = New StampaInPunti
         Me.Document.Print()
     End Sub
+
+    ' Mono's printer graphics draws lines in the page's hundredths of an inch but curves and text in
+    ' points; drawing in points scaled to hundredths keeps every part of the chart in its place.
+    Private Class StampaInPunti
+        Inherits Drawing.Printing.StandardPrintController
+
+        Public Overrides Function OnStartPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs) As Graphics
+            Dim Grafica As Graphics = MyBase.OnStartPage(document, e)
+            Grafica.PageUnit = GraphicsUnit.Point
+            Grafica.ScaleTransform(0.72F, 0.72F)
+            Return Grafica
+        End Function
+    End Class
 End Class

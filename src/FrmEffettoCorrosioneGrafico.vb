@@ -328,7 +328,6 @@ Public Class FrmEffettoCorrosioneGrafico
             ' Creare un oggetto da stampare, il disegno
             Dim gx As Graphics = e.Graphics
             DisegnaGrafico(gx)
-            gx.Dispose()
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")
         End Try

@@ -452,10 +452,6 @@ Public Class FrmEffettoDimensioneGrafico
             ' on-screen control, so the printed chart has the same dimensions in the printer's
             ' page units.
             DisegnaGrafico(e.Graphics)
-
-            'Usare questo solo quando il processo di stampa abbia finito
-            'di usare il grafico
-            e.Graphics.Dispose()
         Catch ex As Exception
             Call MostraErrore(ex, "Stampa Effetto dimensionale")
         End Try

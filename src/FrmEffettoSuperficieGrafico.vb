@@ -495,6 +495,25 @@ Public Class FrmEffettoSuperficieGrafico
 
     End Function
 
+    Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
+        Dim DlgStampaSelezionaStampante As New ClsPrintPreviewDialogSelectPrinter
+
+        StampaDocumento.DefaultPageSettings.Landscape = True
+        ' Removing the handler first keeps repeated clicks from drawing the page more than once.
+        RemoveHandler StampaDocumento.PrintPage, AddressOf StampaDocumento_StampaPagina
+        AddHandler StampaDocumento.PrintPage, AddressOf StampaDocumento_StampaPagina
+        DlgStampaSelezionaStampante.Document = StampaDocumento
+        DlgStampaSelezionaStampante.ShowDialog()
+    End Sub
+
+    Private Sub StampaDocumento_StampaPagina(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Try
+            DisegnaGrafico(e.Graphics)
+        Catch ex As Exception
+            MostraErrore(ex, "Stampa Effetto superficie")
+        End Try
+    End Sub
+
     Private Sub TxtAsseX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtAsseX.TextChanged
         ' Redraws, and so recomputes the factor, on every keystroke.
         GraficoEffetto.Refresh()

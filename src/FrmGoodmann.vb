@@ -721,7 +721,6 @@ Public Class FrmGoodmann
             Dim oGraphic As Graphics
             oGraphic = e.Graphics
             DisegnaGraficoGoodMann(oGraphic)
-            oGraphic.Dispose()
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")
         End Try

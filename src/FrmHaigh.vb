@@ -840,7 +840,6 @@ Public Class FrmHaigh
         Try
             Dim g As Graphics = e.Graphics
             DisegnaGrafico(g)
-            g.Dispose()
 
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")

@@ -1002,7 +1002,6 @@ Public Class FrmWohler
             Dim g As System.Drawing.Graphics
             g = e.Graphics
             DisegnaGrafico(g)
-            g.Dispose()
 
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")
