@@ -22,20 +22,35 @@ Public Class AvvioTests
 
     <Fact>
     Sub SceglieIlMaterialeDallArchivio()
-        Dim Righe As Integer
-        Call New Regia().
-            Su(Of FrmScegliMateriale)(Sub(f)
-                                          Righe = f.GrdDatiMateriali.Rows.Count
-                                          f.BdsDatiMateriali.Position = f.BdsDatiMateriali.Find("CodiceDatiMateriale", 8)
-                                          f.CmdScegli.PerformClick()
-                                      End Sub).
-            Su(Of FrmMdiInizio)(Sub(f) f.Close()).
-            Esegue(Sub() Global.Fatica.My.MyProject.Forms.FrmMdiInizio.ShowDialog())
+        Dim Righe As Integer, Nome = ""
+        Regia.DallaFinestraPrincipale().
+            Su(Of FrmMdiInizio)(Sub(f)
+                                    Righe = Global.Fatica.My.MyProject.Forms.FrmScegliMateriale.GrdDatiMateriali.Rows.Count
+                                    Nome = f.BarraStato.Panels("NomeMateriale").Text
+                                    f.Close()
+                                End Sub).
+            EsegueDallaFinestraPrincipale()
         Assert.Equal(18, Righe)
         Assert.Equal(700.0F, DatiMateriale.TensioneRottura)
         Assert.Equal(490.0F, DatiMateriale.TensioneSnervamento)
         Assert.Equal(350.0F, DatiMateriale.TensioneLimitefatica)
-        Assert.Equal("C 45  bonificato", Global.Fatica.My.MyProject.Forms.FrmMdiInizio.BarraStato.Panels("NomeMateriale").Text)
+        Assert.Equal("C 45  bonificato", Nome)
+    End Sub
+
+    <Fact>
+    Sub LOpzioneWohlerMostraIlTipoDiGrafico()
+        Dim ConWohler, ConHaigh As Boolean
+        Regia.DallaFinestraPrincipale().
+            Su(Of FrmMdiInizio)(Sub(f)
+                                    f.OpzWohler.Checked = True
+                                    ConWohler = f.GbrTipoGraficoW.Visible
+                                    f.OpzHaigh.Checked = True
+                                    ConHaigh = f.GbrTipoGraficoW.Visible
+                                    f.Close()
+                                End Sub).
+            EsegueDallaFinestraPrincipale()
+        Assert.True(ConWohler)
+        Assert.False(ConHaigh)
     End Sub
 
 End Class

@@ -1,0 +1,61 @@
+Imports System.Reflection
+
+Public Class GoodmanTests
+
+    ' Goodman line for tension-compression: σmax = 350 + 0,5 σm; the load line σmax = 3 σm meets it
+    ' at σm 140, σmax 420, below yield 490, so the factor is 140 / 100 = 1,4.
+    <Fact>
+    Sub GoodmanDaIlGradoDiSicurezzaDelPuntoDiLavoro()
+        Dim Grado = "", TensMax = "", TensMed = ""
+        Regia.DallaFinestraPrincipale().
+            Su(Of FrmMdiInizio)(Sub(f)
+                                    f.MnuGraficoGoodmann.PerformClick()
+                                    f.Close()
+                                End Sub).
+            Su(Of FrmGoodmann)(Sub(f)
+                                   f.MtxtMediaLavoro.Text = "100"
+                                   f.MtxtMassimaLavoro.Text = "300"
+                                   Grado = f.EtiGradoSicurezza.Text
+                                   TensMax = f.EtiTensMaxE.Text
+                                   TensMed = f.EtiTensMedE.Text
+                                   f.CmdChiude.PerformClick()
+                               End Sub).
+            EsegueDallaFinestraPrincipale()
+        Assert.Equal("1,4", Grado)
+        Assert.Equal("420,0", TensMax)
+        Assert.Equal("140,0", TensMed)
+    End Sub
+
+    ' Ctrl+D in the Cd box: diameter 40 gives Cd = 1,324 · 40^-0,1212 = 0,85. With Applica and
+    ' Effettivo the fatigue limit is 350 · 0,85 = 297,5, the Goodman slope (700 - 297,5) / 700 =
+    ' 0,575, so σm = 297,5 / (3 - 0,575) = 122,7 and the factor 1,2.
+    <Fact>
+    Sub CtrlDPortaIlCoefficienteDimensionaleNelDiagrammaRidotto()
+        Dim Totale = "", Grado = ""
+        Regia.DallaFinestraPrincipale().
+            Su(Of FrmMdiInizio)(Sub(f)
+                                    f.MnuGraficoGoodmann.PerformClick()
+                                    f.Close()
+                                End Sub).
+            Su(Of FrmGoodmann)(Sub(f)
+                                   GetType(FrmGoodmann).GetMethod("Tasto_Giu", BindingFlags.NonPublic Or BindingFlags.Instance).
+                                       Invoke(f, {f.FattoreCd, New KeyEventArgs(Keys.Control Or Keys.D)})
+                                   Totale = f.EtiCoefficienteRiduzione.Text
+                                   f.CkCalcolaConCoefficienti.Checked = True
+                                   f.CKGradoSicurezzaEffettivo.Checked = True
+                                   f.MtxtMediaLavoro.Text = "100"
+                                   f.MtxtMassimaLavoro.Text = "300"
+                                   Grado = f.EtiGradoSicurezza.Text
+                                   f.CmdChiude.PerformClick()
+                               End Sub).
+            Su(Of FrmEffettoDimensioneGrafico)(Sub(f)
+                                                   f.TxtAsseX.Text = "40"
+                                                   f.CmdAggiorna.PerformClick()
+                                               End Sub).
+            EsegueDallaFinestraPrincipale()
+        Assert.Equal(0.85F, DatiLavoro.CoeffCd)
+        Assert.Equal("0,85", Totale)
+        Assert.Equal("1,2", Grado)
+    End Sub
+
+End Class
