@@ -58,4 +58,31 @@ Public Class GoodmanTests
         Assert.Equal("1,2", Grado)
     End Sub
 
+    ' The branches of F_GradoSicurezza on the tension-compression line σmax = 350 + 0,5 σm, yield 490.
+    <Fact>
+    Sub GradoDiSicurezzaCaricoAlternatoRettaPiuPiattaESnervamento()
+        Dim Risultati As New List(Of String)
+        Dim Stato = ""
+        Regia.DallaFinestraPrincipale().
+            Su(Of FrmMdiInizio)(Sub(f)
+                                    f.MnuGraficoGoodmann.PerformClick()
+                                    f.Close()
+                                End Sub).
+            Su(Of FrmGoodmann)(Sub(f)
+                                   For Each Lavoro In {({"0", "175"}), ({"250", "300"}), ({"400", "150"})}
+                                       f.MtxtMediaLavoro.Text = Lavoro(0)
+                                       f.MtxtMassimaLavoro.Text = Lavoro(1)
+                                       Risultati.Add(f.EtiGradoSicurezza.Text & " " & f.EtiTensMedE.Text & " " & f.EtiTensMaxE.Text)
+                                   Next
+                                   Stato = Global.Fatica.My.MyProject.Forms.FrmMdiInizio.BarraStato.Panels(0).Text
+                                   f.CmdChiude.PerformClick()
+                               End Sub).
+            EsegueDallaFinestraPrincipale()
+        ' Alternating load: 350 / 175. Load line σmax = 1,2 σm meets the Goodman line at σmax 600,
+        ' above yield: the point slides to σmax 490, σm 490 / 1,2 = 408,3, factor 490 / 300.
+        ' Load line 0,375 σm, flatter than the Goodman line: no factor, and the error is shown.
+        Assert.Equal({"2,0 0,0 175,0", "1,6 408,3 490,0", "  "}, Risultati)
+        Assert.Equal("Errore nel calcolo del coefficiente di sicurezza", Stato)
+    End Sub
+
 End Class
