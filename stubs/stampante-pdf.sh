@@ -1,7 +1,7 @@
 #!/bin/bash
 # Stand-in printer device: makes Debian's cups with cups-pdf this machine's default printer, "PDF",
 # so that Fatica's print preview has a printer to lay out its page for and printing from it writes
-# a PDF (cups-pdf puts it in /var/spool/cups-pdf/ANONYMOUS, or ~/PDF for a logged-in user).
+# a PDF (cups-pdf puts it in the PDF folder of the user who prints, ~/PDF).
 set -e
 need=""
 for p in cups printer-driver-cups-pdf; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done

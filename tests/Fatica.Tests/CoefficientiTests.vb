@@ -8,10 +8,7 @@ Public Class CoefficientiTests
     Sub RugositaSuperficialeDaFinituraERottura()
         Dim Valore = ""
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuRugositàSuperficiale.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuRugositàSuperficiale).
             Su(Of FrmEffettoSuperficieGrafico)(Sub(f)
                                                    f.CmbTipoRugosita.SelectedIndex = 2
                                                    Valore = f.EtiValoreK.Text
@@ -28,10 +25,7 @@ Public Class CoefficientiTests
     Sub SezioneDaFormaECarico()
         Dim Valore = ""
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuSezione.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuSezione).
             Su(Of FrmEffettoSezioneGrafico)(Sub(f)
                                                 f.OpzQuadrata.Checked = True
                                                 f.OpzFleRo.Checked = True
@@ -49,10 +43,7 @@ Public Class CoefficientiTests
     Sub CorrosioneDaAcquaERottura()
         Dim Co = "", Valore = ""
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuCorrosione.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuCorrosione).
             Su(Of FrmEffettoCorrosioneGrafico)(Sub(f)
                                                    f.CmbTipoCorrosione.SelectedIndex = 0
                                                    Co = f.EtiValoreCo.Text
@@ -72,10 +63,7 @@ Public Class CoefficientiTests
         Dim Stampanti As New List(Of String)
         Dim Pagina As Bitmap = Nothing
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuDimensioni.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuDimensioni).
             Su(Of FrmEffettoDimensioneGrafico)(Sub(f)
                                                    f.TxtAsseX.Text = "40"
                                                    f.CmdStampa.PerformClick()

@@ -8,10 +8,7 @@ Public Class GoodmanTests
     Sub GoodmanDaIlGradoDiSicurezzaDelPuntoDiLavoro()
         Dim Grado = "", TensMax = "", TensMed = ""
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuGraficoGoodmann.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuGraficoGoodmann).
             Su(Of FrmGoodmann)(Sub(f)
                                    f.MtxtMediaLavoro.Text = "100"
                                    f.MtxtMassimaLavoro.Text = "300"
@@ -33,10 +30,7 @@ Public Class GoodmanTests
     Sub CtrlDPortaIlCoefficienteDimensionaleNelDiagrammaRidotto()
         Dim Totale = "", Grado = ""
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuGraficoGoodmann.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuGraficoGoodmann).
             Su(Of FrmGoodmann)(Sub(f)
                                    GetType(FrmGoodmann).GetMethod("Tasto_Giu", BindingFlags.NonPublic Or BindingFlags.Instance).
                                        Invoke(f, {f.FattoreCd, New KeyEventArgs(Keys.Control Or Keys.D)})
@@ -64,10 +58,7 @@ Public Class GoodmanTests
         Dim Risultati As New List(Of String)
         Dim Stato = ""
         Regia.DallaFinestraPrincipale().
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuGraficoGoodmann.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuGraficoGoodmann).
             Su(Of FrmGoodmann)(Sub(f)
                                    For Each Lavoro In {({"0", "175"}), ({"250", "300"}), ({"400", "150"})}
                                        f.MtxtMediaLavoro.Text = Lavoro(0)

@@ -12,10 +12,7 @@ Public Class HaighTests
         DatiLavoro.TensioneMedia = 100
         DatiLavoro.TensioneMassima = 300
         Inizio.
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuGraficoHaigh.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuGraficoHaigh).
             Su(Of FrmHaigh)(Sub(f)
                                 For Each Modo In {f.OpzMediaCostante, f.OpzRCostante, f.OpzMinCostante}
                                     Modo.Checked = True
@@ -38,10 +35,7 @@ Public Class HaighTests
         DatiLavoro.TensioneMassima = 300
         DatiLavoro.CoeffKf = 2
         Inizio.
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuGraficoHaigh.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuGraficoHaigh).
             Su(Of FrmHaigh)(Sub(f)
                                 f.CkCalcolaConCoefficienti.Checked = True
                                 f.CKGradoSicurezzaEffettivo.Checked = True

@@ -17,6 +17,14 @@ Friend Class Regia
                                                      End Sub)
     End Function
 
+    ' The main window's menu item opens its window, modal; the main window closes after it.
+    Function DalMenu(ByVal Voce As Func(Of FrmMdiInizio, ToolStripMenuItem)) As Regia
+        Return Su(Of FrmMdiInizio)(Sub(f)
+                                       Voce(f).PerformClick()
+                                       f.Close()
+                                   End Sub)
+    End Function
+
     Sub EsegueDallaFinestraPrincipale()
         Esegue(Sub() Global.Fatica.My.MyProject.Forms.FrmMdiInizio.ShowDialog())
     End Sub

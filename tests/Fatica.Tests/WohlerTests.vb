@@ -11,10 +11,7 @@ Public Class WohlerTests
         DatiLavoro.TensioneMedia = 100
         DatiLavoro.TensioneMassima = 300
         Inizio.
-            Su(Of FrmMdiInizio)(Sub(f)
-                                    f.MnuWohler.PerformClick()
-                                    f.Close()
-                                End Sub).
+            DalMenu(Function(f) f.MnuWohler).
             Su(Of FrmWohler)(Sub(f)
                                  DaTensione = f.EtiTensAmpiezzaLavoro.Text
                                  Cicli = f.EtiNumCicliFaticaLavoro.Text
