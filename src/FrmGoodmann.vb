@@ -176,7 +176,7 @@ Public Class FrmGoodmann
     ''' Unchecking a chart type also unchecks and disables its option button, so a checked option
     ''' always has its curve shown.
     ''' </summary>
-    Private Sub Cambiovalore_CK(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CKGradoSicurezzaEffettivo.CheckedChanged, CkFlessioneRotante.CheckedChanged, CkTorsioneAlternata.CheckedChanged, CkTrazioneCompressione.CheckedChanged, CkMedesimoGadoSicurezza.CheckedChanged
+    Private Sub Cambiovalore_CK(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CKGradoSicurezzaEffettivo.CheckedChanged, CkFlessioneRotante.CheckedChanged, CkTorsioneAlternata.CheckedChanged, CkTrazioneCompressione.CheckedChanged, CkMedesimoGadoSicurezza.CheckedChanged, CkCalcolaConCoefficienti.CheckedChanged
         Select Case sender.name
             Case "CkFlessioneRotante"
                 If CkFlessioneRotante.Checked Then
@@ -199,7 +199,7 @@ Public Class FrmGoodmann
                     OpzTraCom.Checked = False
                     OpzTraCom.Enabled = False
                 End If
-            Case "CkgraficoRidotto"
+            Case "CkCalcolaConCoefficienti"
                 If Not CkCalcolaConCoefficienti.Checked Then
                     CKGradoSicurezzaEffettivo.Enabled = False
                 Else

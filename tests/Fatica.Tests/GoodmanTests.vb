@@ -25,7 +25,8 @@ Public Class GoodmanTests
 
     ' Ctrl+D in the Cd box: diameter 40 gives Cd = 1,324 · 40^-0,1212 = 0,85. With Applica and
     ' Effettivo the fatigue limit is 350 · 0,85 = 297,5, the Goodman slope (700 - 297,5) / 700 =
-    ' 0,575, so σm = 297,5 / (3 - 0,575) = 122,7 and the factor 1,2.
+    ' 0,575, so σm = 297,5 / (3 - 0,575) = 122,7 and the factor 1,2; without Applica, Effettivo is
+    ' off and the factor is 1,4 again.
     <Fact>
     Sub CtrlDPortaIlCoefficienteDimensionaleNelDiagrammaRidotto()
         Dim Totale = "", Grado = ""
@@ -40,6 +41,8 @@ Public Class GoodmanTests
                                    f.MtxtMediaLavoro.Text = "100"
                                    f.MtxtMassimaLavoro.Text = "300"
                                    Grado = f.EtiGradoSicurezza.Text
+                                   f.CkCalcolaConCoefficienti.Checked = False
+                                   Grado &= " " & f.EtiGradoSicurezza.Text
                                    f.CmdChiude.PerformClick()
                                End Sub).
             Su(Of FrmEffettoDimensioneGrafico)(Sub(f)
@@ -49,7 +52,7 @@ Public Class GoodmanTests
             EsegueDallaFinestraPrincipale()
         Assert.Equal(0.85F, DatiLavoro.CoeffCd)
         Assert.Equal("0,85", Totale)
-        Assert.Equal("1,2", Grado)
+        Assert.Equal("1,2 1,4", Grado)
     End Sub
 
     ' The branches of F_GradoSicurezza on the tension-compression line σmax = 350 + 0,5 σm, yield 490.
