@@ -65,8 +65,10 @@ Public Class FrmGoodmann
     End Sub
 
     Private Sub CmdMateriale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdMateriale.Click
-        FrmScegliMateriale.Show()
         FrmScegliMateriale.EtiQuadro.Text = "1"
+        FrmScegliMateriale.ShowDialog()
+        AggiornaValoriDati()
+        Grafico.Refresh()
     End Sub
     Private Sub Grafico_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grafico.MouseMove
         ' Control.MousePosition is in screen coordinates, not picture-box ones.

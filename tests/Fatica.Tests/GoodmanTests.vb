@@ -23,6 +23,25 @@ Public Class GoodmanTests
         Assert.Equal("140,0", TensMed)
     End Sub
 
+    ' Materiale opens the archive over Goodman; C 25 chosen there (550, 370, 275) replaces C 45.
+    <Fact>
+    Sub MaterialeRidisegnaGoodmanColMaterialeScelto()
+        Dim Valori = ""
+        Regia.DallaFinestraPrincipale().
+            DalMenu(Function(f) f.MnuGraficoGoodmann).
+            Su(Of FrmGoodmann)(Sub(f) f.CmdMateriale.PerformClick()).
+            Su(Of FrmScegliMateriale)(Sub(f)
+                                          f.BdsDatiMateriali.Position = f.BdsDatiMateriali.Find("CodiceDatiMateriale", 5)
+                                          f.CmdScegli.PerformClick()
+                                      End Sub).
+            Su(Of FrmGoodmann)(Sub(f)
+                                   Valori = f.MtxtRottura.Text & " " & f.MtxtSnervamento.Text & " " & f.MtxtFatica.Text
+                                   f.CmdChiude.PerformClick()
+                               End Sub).
+            EsegueDallaFinestraPrincipale()
+        Assert.Equal("550 370 275", Valori)
+    End Sub
+
     ' Ctrl+D in the Cd box: diameter 40 gives Cd = 1,324 · 40^-0,1212 = 0,85. With Applica and
     ' Effettivo the fatigue limit is 350 · 0,85 = 297,5, the Goodman slope (700 - 297,5) / 700 =
     ' 0,575, so σm = 297,5 / (3 - 0,575) = 122,7 and the factor 1,2; without Applica, Effettivo is
