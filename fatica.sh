@@ -6,13 +6,15 @@ set -e
 cd "$(dirname "$0")"
 need=""
 for p in mono-runtime mono-devel libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil \
-         libmono-system-data-datasetextensions4.0-cil xvfb xauth; do
+         libmono-system-data-datasetextensions4.0-cil xvfb xauth fonts-urw-base35; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need; fi
 bash stubs/stampante-pdf.sh
 # Mono takes the culture from LANG: the program reads decimals with a comma, as its users write them.
 export MONO_IOMAP=all
+# The stand-in for the forms' "Microsoft Sans Serif", so that the small buttons show their captions.
+export FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
 case "$1" in
 test)
     dotnet build tests/Fatica.Tests -c Release
