@@ -75,9 +75,10 @@ Public Class FrmEffettoCorrosioneGrafico
 
     ''' <summary>
     ''' Saves the inverse exactly as shown, so it reflects the last paint. The text is empty when Rm
-    ''' is not positive.
+    ''' is not positive or no water is chosen, and then nothing is saved.
     ''' </summary>
     Private Sub CmdAggiorna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAggiorna.Click
+        If EtiValoreK.Text = "" Then Exit Sub
         VbAvvioFatica.DatiLavoro.CoeffCc = EtiValoreK.Text
         Me.Close()
         Me.Dispose()
@@ -187,7 +188,7 @@ Public Class FrmEffettoCorrosioneGrafico
 
             'disegno dei punti
             Dim Xtemporaneo As Double = Val(TxtAsseX.Text)
-            If Xtemporaneo <= 0.0 Then
+            If Xtemporaneo <= 0.0 Or Indice = "" Then
                 EtiValoreK.Text = ""
                 EtiValoreCo.Text = ""
             Else
@@ -240,6 +241,9 @@ Public Class FrmEffettoCorrosioneGrafico
         rectF.X = -40
         rectF.Width = 30
         e.DrawString("Co", font2, Brushes.Black, rectF, stringFormat)
+        For Each Risorsa As IDisposable In New IDisposable() {font1, font2, font3, Pen1, Pen2, Pen3, PenNero, stringFormat}
+            Risorsa.Dispose()
+        Next
 
     End Sub
 
@@ -319,7 +323,11 @@ Public Class FrmEffettoCorrosioneGrafico
             ClsPrintPreviewDialogSelectPrinter.Document = StampaDocumento
             ClsPrintPreviewDialogSelectPrinter.ShowDialog()
         Catch exc As Exception
+            MostraErrore(exc, "Stampa Effetto corrosione")
         Finally
+            ClsPrintPreviewDialogSelectPrinter.Dispose()
+            prevDlg.Dispose()
+            fontPrinter.Dispose()
         End Try
     End Sub
 

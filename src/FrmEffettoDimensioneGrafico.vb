@@ -40,14 +40,15 @@ Public Class FrmEffettoDimensioneGrafico
 
     '**********************************************************************
     Private Sub CmdAggiorna_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdAggiorna.Click
-        'Legge il valore di Cd dall'etichetta
+        'Legge il valore di Cd dall'etichetta; vuota se il diametro non è valido
+        If Me.EtiValoreK.Text = "" Then Exit Sub
         DatiLavoro.CoeffCd = CSng(Me.EtiValoreK.Text)
         Me.Close()
         Me.Dispose()
     End Sub
 
     '**********************************************************************
-    Public Sub TrovaValoriParametro(ByVal TipoDati As String, ByVal ValoreParametro As String, ByVal ParametroInf As Single, ByVal ParametroSup As Single)
+    Public Sub TrovaValoriParametro(ByVal TipoDati As String, ByVal ValoreParametro As String, ByRef ParametroInf As Single, ByRef ParametroSup As Single)
         'TipoDati può essere Dati o Grafico e si riferise ai record della tabella numerici
         Dim RowDati As DataRowView
         Dim RowSel As DataRow
@@ -98,7 +99,7 @@ Public Class FrmEffettoDimensioneGrafico
     End Sub
 
     '**********************************************************************
-    Public Sub TrovaValoriAsseX(ByVal TipoDati As String, ByVal ValoreParametro As String, ByVal AsseXInf As Single, ByVal AsseXSup As Single, ByVal ValoreInf As Single, ByVal ValoreSup As Single)
+    Public Sub TrovaValoriAsseX(ByVal TipoDati As String, ByVal ValoreParametro As String, ByRef AsseXInf As Single, ByRef AsseXSup As Single, ByRef ValoreInf As Single, ByRef ValoreSup As Single)
         'TipoDati può essere Dati o Grafico e si riferise ai record della tabella numerici
         Dim RowDati As DataRowView
         Dim RowSel As DataRow
@@ -336,6 +337,9 @@ Public Class FrmEffettoDimensioneGrafico
         ValoreStringa.X = -40
         ValoreStringa.Width = 25
         e.DrawString("Cd", FontTitoli, Brushes.Black, ValoreStringa, AsseXStringaFmt)
+        For Each Risorsa As IDisposable In New IDisposable() {FontEtichette, FontTitoli, FontLogaritmico, PennaAzzurraLarga, PennaRossa, PennaOrangeLarga, PennaGiallaStretta, PennaPuntiniNeri, PennaNera, AsseXStringaFmt}
+            Risorsa.Dispose()
+        Next
     End Sub
 
     '***********************************************************************
@@ -442,8 +446,12 @@ Public Class FrmEffettoDimensioneGrafico
                 DlgStampaSelezionaStampante.Document = StampaDocumento
                 DlgStampaSelezionaStampante.ShowDialog()
             Catch ex As Exception
+                Call MostraErrore(ex, "Stampa Effetto dimensionale")
             End Try
         End With
+        DlgStampaSelezionaStampante.Dispose()
+        DlgAnteprima.Dispose()
+        FontStampanteCorrente.Dispose()
     End Sub
     '**********************************************************************
     Private Sub StampaDocumento_StampaPagina(ByVal sender As Object, ByVal e As Drawing.Printing.PrintPageEventArgs)

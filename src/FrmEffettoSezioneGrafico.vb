@@ -57,7 +57,8 @@ Public Class FrmEffettoSezioneGrafico
     End Sub
 
     Private Sub CmdAggiorna_Click(sender As Object, e As EventArgs) Handles CmdAggiorna.Click
-        ' Both a shape and a load must be chosen. Otherwise the text is empty and CSng raises.
+        ' Both a shape and a load must be chosen. Otherwise the text is empty and nothing is stored.
+        If EtiValoreK.Text = "" Then Exit Sub
         DatiLavoro.CoeffCq = CSng(EtiValoreK.Text)
         Me.Close()
         Me.Dispose()

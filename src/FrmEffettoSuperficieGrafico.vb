@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Plots the roughness factor against tensile strength, one curve per finish. EtiValoreK is filled
-''' while painting, and Aggiorna stores whatever text it holds.
+''' while painting, and Aggiorna stores the value it holds.
 ''' </summary>
 Public Class FrmEffettoSuperficieGrafico
 
@@ -96,6 +96,8 @@ Public Class FrmEffettoSuperficieGrafico
     Private Sub CmdAggiorna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAggiorna.Click
 
         ' The label is only recomputed on paint, so this stores the text from the latest redraw.
+        ' It is empty while no finish or no strength is given, and then nothing is stored.
+        If EtiValoreK.Text = "" Then Exit Sub
         DatiLavoro.CoeffCs = EtiValoreK.Text
         Me.Close()
         Me.Dispose()
@@ -324,10 +326,10 @@ Public Class FrmEffettoSuperficieGrafico
             ' Val stops at the first character it can't read, so "850,5" gives 850.
             Sigma = Val(TxtAsseX.Text)
             SigmaCorrente = RugositaCerca
-            ' Zero or negative input, including unreadable text, draws no marker and puts fixed
-            ' text in the label.
+            ' Zero or negative input, including unreadable text, draws no marker and clears the
+            ' label.
             If Sigma <= 0 Or SigmaCorrente <= 0 Then
-                EtiValoreK.Text = "vnbvnbvn"
+                EtiValoreK.Text = ""
             Else
 
                 SigmaY = C_r(Sigma, SigmaCorrente)
@@ -392,6 +394,9 @@ Public Class FrmEffettoSuperficieGrafico
             RtFScalaString.Width = 30
 
             .DrawString("Cr", CarattereFuture, Brushes.Black, RtFScalaString, SFScala)
+            For Each Risorsa As IDisposable In New IDisposable() {CarattereAxis, CarattereFuture, CarattereLegenda, PennaLinea, LineaVelInderrogata, LineaDef_s, LineaDef_2, LineaDef_s_esercizio, LineaDef_2_esercizio, LineaDef_2_ritorno, SFScala}
+                Risorsa.Dispose()
+            Next
 
         End With
 
@@ -425,7 +430,7 @@ Public Class FrmEffettoSuperficieGrafico
 
         Select Case I
             Case 1
-                NumeroParametro = 0
+                NumeroParametro = 0.8
             Case 2
                 NumeroParametro = 1.6
             Case 3
@@ -504,6 +509,7 @@ Public Class FrmEffettoSuperficieGrafico
         AddHandler StampaDocumento.PrintPage, AddressOf StampaDocumento_StampaPagina
         DlgStampaSelezionaStampante.Document = StampaDocumento
         DlgStampaSelezionaStampante.ShowDialog()
+        DlgStampaSelezionaStampante.Dispose()
     End Sub
 
     Private Sub StampaDocumento_StampaPagina(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)

@@ -3,54 +3,65 @@ Imports System.Drawing.Printing
 ' The coefficient charts as File > Effetti Riduzione opens them, for C 45 (Rm 700).
 Public Class CoefficientiTests
 
-    ' Lavorato fine is the 3,2 curve: at Rm 700 it gives 0,94.
+    ' Lavorato fine is the 3,2 curve: at Rm 700 it gives 0,94. Before a finish is chosen there is
+    ' no value, and Aggiorna stores nothing.
     <Fact>
     Sub RugositaSuperficialeDaFinituraERottura()
-        Dim Valore = ""
+        Dim Valore = "", Prima = ""
         Regia.DallaFinestraPrincipale().
             DalMenu(Function(f) f.MnuRugositàSuperficiale).
             Su(Of FrmEffettoSuperficieGrafico)(Sub(f)
+                                                   f.CmdAggiorna.PerformClick()
+                                                   Prima = f.EtiValoreK.Text & "|" & DatiLavoro.CoeffCs
                                                    f.CmbTipoRugosita.SelectedIndex = 2
                                                    Valore = f.EtiValoreK.Text
                                                    f.CmdAggiorna.PerformClick()
                                                End Sub).
             EsegueDallaFinestraPrincipale()
+        Assert.Equal("|1", Prima)
         Assert.Equal("0,94", Valore)
         Assert.Equal(0.94F, DatiLavoro.CoeffCs)
     End Sub
 
     ' A square section in rotating bending takes 0,9 from the table, and the Goodman window is
-    ' told the shape.
+    ' told the shape. With the shape alone there is no value, and Aggiorna stores nothing.
     <Fact>
     Sub SezioneDaFormaECarico()
-        Dim Valore = ""
+        Dim Valore = "", Prima = ""
         Regia.DallaFinestraPrincipale().
             DalMenu(Function(f) f.MnuSezione).
             Su(Of FrmEffettoSezioneGrafico)(Sub(f)
                                                 f.OpzQuadrata.Checked = True
+                                                f.CmdAggiorna.PerformClick()
+                                                Prima = f.EtiValoreK.Text & "|" & DatiLavoro.CoeffCq
                                                 f.OpzFleRo.Checked = True
                                                 Valore = f.EtiValoreK.Text
                                                 f.CmdAggiorna.PerformClick()
                                             End Sub).
             EsegueDallaFinestraPrincipale()
+        Assert.Equal("|1", Prima)
         Assert.Equal("0,9", Valore)
         Assert.Equal(0.9F, DatiLavoro.CoeffCq)
     End Sub
 
     ' Fresh water at Rm 700: Co = 1,16484 + 0,00028947 · 700 + 1,8159·10^-6 · 700² = 2,26, and
-    ' the stored coefficient is 1 / 2,26 = 0,44.
+    ' the stored coefficient is 1 / 2,26 = 0,44. Before the water is chosen there is no value, and
+    ' Aggiorna stores nothing.
     <Fact>
     Sub CorrosioneDaAcquaERottura()
-        Dim Co = "", Valore = ""
+        Dim Co = "", Valore = "", Prima = ""
         Regia.DallaFinestraPrincipale().
             DalMenu(Function(f) f.MnuCorrosione).
             Su(Of FrmEffettoCorrosioneGrafico)(Sub(f)
+                                                   f.CmdAggiorna.PerformClick()
+                                                   Prima = f.EtiValoreK.Text & "|" & DatiLavoro.CoeffCc
                                                    f.CmbTipoCorrosione.SelectedIndex = 0
                                                    Co = f.EtiValoreCo.Text
                                                    Valore = f.EtiValoreK.Text
                                                    f.CmdAggiorna.PerformClick()
                                                End Sub).
             EsegueDallaFinestraPrincipale()
+        Assert.Equal("|1", Prima)
         Assert.Equal("2,26", Co)
         Assert.Equal("0,44", Valore)
         Assert.Equal(0.44F, DatiLavoro.CoeffCc)

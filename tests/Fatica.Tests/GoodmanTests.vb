@@ -45,10 +45,10 @@ Public Class GoodmanTests
     ' Ctrl+D in the Cd box: diameter 40 gives Cd = 1,324 · 40^-0,1212 = 0,85. With Applica and
     ' Effettivo the fatigue limit is 350 · 0,85 = 297,5, the Goodman slope (700 - 297,5) / 700 =
     ' 0,575, so σm = 297,5 / (3 - 0,575) = 122,7 and the factor 1,2; without Applica, Effettivo is
-    ' off and the factor is 1,4 again.
+    ' off and the factor is 1,4 again. Aggiorna before a diameter is given stores nothing.
     <Fact>
     Sub CtrlDPortaIlCoefficienteDimensionaleNelDiagrammaRidotto()
-        Dim Totale = "", Grado = ""
+        Dim Totale = "", Grado = "", Prima = ""
         Regia.DallaFinestraPrincipale().
             DalMenu(Function(f) f.MnuGraficoGoodmann).
             Su(Of FrmGoodmann)(Sub(f)
@@ -65,10 +65,13 @@ Public Class GoodmanTests
                                    f.CmdChiude.PerformClick()
                                End Sub).
             Su(Of FrmEffettoDimensioneGrafico)(Sub(f)
+                                                   f.CmdAggiorna.PerformClick()
+                                                   Prima = f.EtiValoreK.Text & "|" & DatiLavoro.CoeffCd
                                                    f.TxtAsseX.Text = "40"
                                                    f.CmdAggiorna.PerformClick()
                                                End Sub).
             EsegueDallaFinestraPrincipale()
+        Assert.Equal("|1", Prima)
         Assert.Equal(0.85F, DatiLavoro.CoeffCd)
         Assert.Equal("0,85", Totale)
         Assert.Equal("1,2 1,4", Grado)
