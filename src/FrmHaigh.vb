@@ -188,10 +188,12 @@ Public Class FrmHaigh
         If CBool(CallByName(sender, "focused", CallType.Get)) Then
             'evito giri ripetuti
             Dim StrAppoggio As String = CStr(CallByName(sender, "text", CallType.Get))
+            ' A box cleared or not numeric while typing reads as 0, as in the Wöhler window.
+            If Not IsNumeric(StrAppoggio) Then StrAppoggio = "0"
 
             Select Case CallByName(sender, "name", CallType.Get)
                 Case "TxtMassimaLavoro"
-                    DatiLavoro.TensioneMassima = CInt(TxtMassimaLavoro.Text)
+                    DatiLavoro.TensioneMassima = CInt(StrAppoggio)
                 Case "TxtMediaLavoro"
                     Try
                         ' CInt throws on empty or non-numeric text; the mean then becomes -1 after
@@ -204,11 +206,11 @@ Public Class FrmHaigh
 
                 Case "MtxtRottura"
 
-                    DatiMateriale.TensioneRottura = MtxtRottura.Text
+                    DatiMateriale.TensioneRottura = StrAppoggio
                 Case "MtxtSnervamento"
-                    DatiMateriale.TensioneSnervamento = MtxtSnervamento.Text
+                    DatiMateriale.TensioneSnervamento = StrAppoggio
                 Case "MtxtFatica"
-                    DatiMateriale.TensioneLimitefatica = MtxtFatica.Text
+                    DatiMateriale.TensioneLimitefatica = StrAppoggio
             End Select
 
             Grafico.Refresh()
@@ -239,7 +241,9 @@ Public Class FrmHaigh
         Try
 
             Dim myPoints() As System.Drawing.Point = Punti
-            ' Creare il percorso grafico.
+            ' Creare il percorso grafico, dopo aver liberato quello della chiamata precedente.
+            If Poligono IsNot Nothing Then Poligono.Dispose()
+            If Regione IsNot Nothing Then Regione.Dispose()
             Poligono = New Drawing2D.GraphicsPath
             ' Aggiunge il poligono al percorso.
             Poligono.AddPolygon(myPoints)
@@ -741,6 +745,9 @@ Public Class FrmHaigh
         rect.X = Xcor(sigmaSnerv * 0.94)
 
         Grf.DrawString(s, Caratt11, Brushes.Black, rect, sf)
+        For Each Risorsa As IDisposable In New IDisposable() {fntVoce, Caratt11, fntArial5, cp, RettaTan, Retta, RettaRot, Ass, AssX, Ray, Tratteggio, PoligonoF, LineaVitaInfinita, sf}
+            Risorsa.Dispose()
+        Next
 
     End Sub
 
@@ -833,7 +840,11 @@ Public Class FrmHaigh
             Dialogo.Document = StampaDocumento
             Dialogo.ShowDialog()
         Catch ex As Exception
+            MostraErrore(ex, "Stampa")
         End Try
+        Dialogo.Dispose()
+        stampante.Dispose()
+        Stamp.Dispose()
     End Sub
 
     Private Sub StampaDocumento_StampaPagina(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)

@@ -26,7 +26,8 @@ Public Class HaighTests
     End Sub
 
     ' With Kf 2 the reduced line is σa = 175 - 0,25 σm: at σm 100 it gives 150, so 150 / 200.
-    ' A yield above rupture stops the drawing with the error in the status bar.
+    ' A yield above rupture stops the drawing with the error in the status bar. Boxes cleared while
+    ' typing read as 0: an empty rupture is wrong data too.
     <Fact>
     Sub HaighRidottoEDatiErrati()
         Dim Ridotto = "", Stato = ""
@@ -44,11 +45,19 @@ Public Class HaighTests
                                 DatiMateriale.TensioneSnervamento = 800
                                 f.Grafico.Refresh()
                                 Stato = Global.Fatica.My.MyProject.Forms.FrmMdiInizio.BarraStato.Panels(0).Text
+                                DatiMateriale.TensioneSnervamento = 490
+                                f.TxtMassimaLavoro.Focus()
+                                f.TxtMassimaLavoro.Text = ""
+                                f.MtxtRottura.Focus()
+                                f.MtxtRottura.Text = ""
+                                Stato &= " " & Global.Fatica.My.MyProject.Forms.FrmMdiInizio.BarraStato.Panels(0).Text
                                 f.CmdChiude.PerformClick()
                             End Sub).
             EsegueDallaFinestraPrincipale()
         Assert.Equal("0,75", Ridotto)
-        Assert.Equal("Errore nei dati", Stato)
+        Assert.Equal("Errore nei dati Errore nei dati", Stato)
+        Assert.Equal(0.0F, DatiLavoro.TensioneMassima)
+        Assert.Equal(0.0F, DatiMateriale.TensioneRottura)
     End Sub
 
     ' Rm 600, Re 400, fatigue limit 250: the Goodman line meets the yield line at σm 257,1, σa
