@@ -258,15 +258,16 @@ Public Class FrmWohler
 
     ''' <summary>
     ''' The cycles box is in thousands, so 50 becomes 50,000. A count of 0 formats as empty text.
+    ''' The key filter lets the comma through as the decimal separator; Val reads it as a point.
     ''' </summary>
     Private Sub ValoriLavoro_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMediaLavoro.TextChanged, TxtCicliFaticaLavoro.TextChanged, TxtMassimaLavoro.TextChanged
         If sender.focused Then
             Select Case sender.name
                 Case "TxtCicliFaticaLavoro"
-                    DatiLavoro.NumeroCicliLavoro = Val(TxtCicliFaticaLavoro.Text) * 1000
+                    DatiLavoro.NumeroCicliLavoro = Val(Replace(TxtCicliFaticaLavoro.Text, ",", ".")) * 1000
                     EtiNumCicliFaticaLavoro.Text = DatiLavoro.NumeroCicliLavoro.ToString("###,###,###")
                 Case "TxtMassimaLavoro"
-                    DatiLavoro.TensioneMassima = Val(TxtMassimaLavoro.Text)
+                    DatiLavoro.TensioneMassima = Val(Replace(TxtMassimaLavoro.Text, ",", "."))
                     ' Typing a maximum stress clears the cycles, so the calculation solves them
                     ' from the stress. Clearing the box here raises its TextChanged, but that box
                     ' is not focused, so it is ignored.
@@ -274,7 +275,7 @@ Public Class FrmWohler
                     TxtCicliFaticaLavoro.Text = ""
                 Case "TxtMediaLavoro"
                     Try
-                        DatiLavoro.TensioneMedia = Val(TxtMediaLavoro.Text)
+                        DatiLavoro.TensioneMedia = Val(Replace(TxtMediaLavoro.Text, ",", "."))
                     Catch ex As Exception
                         MostraErrore(ex, "")
                         ' −1 marks an unreadable mean. AggiornaDatiCurveCalcolo rejects negative
@@ -303,13 +304,13 @@ Public Class FrmWohler
             TxtMassimaLavoro.Enabled = False
             If OptTensione.Checked Then
                 TxtMassimaLavoro.Enabled = True
-                DatiLavoro.TensioneMassima = CInt(Val(TxtMassimaLavoro.Text))
+                DatiLavoro.TensioneMassima = CInt(Val(Replace(TxtMassimaLavoro.Text, ",", ".")))
                 DatiLavoro.OpzioneTensioneMassima = True
                 DatiLavoro.NumeroCicliLavoro = 0
             Else
                 DatiLavoro.OpzioneTensioneMassima = False  '   un numero di cicli applicato
                 TxtCicliFaticaLavoro.Enabled = True
-                DatiLavoro.NumeroCicliLavoro = CSng(Val(TxtCicliFaticaLavoro.Text)) * 1000
+                DatiLavoro.NumeroCicliLavoro = CSng(Val(Replace(TxtCicliFaticaLavoro.Text, ",", "."))) * 1000
                 DatiLavoro.TensioneMassima = 0
             End If
         End If
@@ -713,6 +714,9 @@ Public Class FrmWohler
         trect.Width = 300
         trect.Height = 30
         g.DrawString("Tensione media   σm", Font10, System.Drawing.Brushes.Black, trect, strFormat)
+        For Each Risorsa As IDisposable In New IDisposable() {Font8, Font10, font5, PenStByl, PenAsseX, PenStRosso, PenYield, PenQuadro, PenNero, PenLavoro, PenMagenta, strFormat}
+            Risorsa.Dispose()
+        Next
 
     End Sub
 
@@ -996,6 +1000,9 @@ Public Class FrmWohler
             End Try
 
         End With
+        FinestraDialogo.Dispose()
+        AnteprimaStamp.Dispose()
+        runningFont.Dispose()
     End Sub
     Private Sub StampaDocumento_StampaPagina(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Try
