@@ -182,7 +182,7 @@ Partial Class FrmScegliMateriale
         '
         Me.CaricoRottura.DataPropertyName = "CaricoRottura"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle3.NullValue = "N0"
+        DataGridViewCellStyle3.Format = "N0"
         DataGridViewCellStyle3.Padding = New System.Windows.Forms.Padding(0, 0, 3, 0)
         Me.CaricoRottura.DefaultCellStyle = DataGridViewCellStyle3
         Me.CaricoRottura.HeaderText = "Carico Rottura"

@@ -44,10 +44,11 @@ Public Class FrmScegliMateriale
 
 
         Dim NomeMateriale As String = BdsDatiMateriali.Current.row.C_Nomemateriale
+        Dim MaterialePrecedente As Strutture.TipoDatiMateriale = Strutture.DatiMateriale
 
         Try
             Strutture.DatiMateriale.CodiceDatiMateriale = BdsDatiMateriali.Current.row.CodiceDatiMateriale
-            Strutture.DatiMateriale.CodiceMateriale = BdsDatiMateriali.Current.row.CodiceDatiMateriale
+            Strutture.DatiMateriale.CodiceMateriale = BdsDatiMateriali.Current.row.CodiceNomeMateriale
             Strutture.DatiMateriale.NomeMateriale = BdsDatiMateriali.Current.row.C_NomeMateriale_Trattamento
             Strutture.DatiMateriale.TensioneLimitefatica = BdsDatiMateriali.Current.row.Limitedifatica
             Strutture.DatiMateriale.TensioneRottura = BdsDatiMateriali.Current.row.caricorottura
@@ -57,11 +58,12 @@ Public Class FrmScegliMateriale
             Strutture.DatiMateriale.NumeroCicliFatica = 2000000.0
         Catch ex As Exception
             MostraErrore(ex, "Sceglie materiale")
-
+            ' A row that cannot be read is not chosen: the earlier material stays and the window
+            ' stays open.
+            Strutture.DatiMateriale = MaterialePrecedente
+            Exit Sub
         End Try
 
-        ' Runs even when the Try above failed, so the status bar then keeps the earlier material
-        ' name.
         FrmMdiInizio.BarraStato.Panels.Item("NomeMateriale").Text = Strutture.DatiMateriale.NomeMateriale
 
         Me.Close()
@@ -313,6 +315,7 @@ ErrFound:
 
 
         Catch ex As Exception
+            CnDatiMateriali.Close()
             MostraErrore(ex, "Apre archivio materiali")
         End Try
 
