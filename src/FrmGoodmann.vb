@@ -71,9 +71,9 @@ Public Class FrmGoodmann
         Grafico.Refresh()
     End Sub
     Private Sub Grafico_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grafico.MouseMove
-        ' Control.MousePosition is in screen coordinates, not picture-box ones.
-        EtiPosix.Text = sender.mouseposition.x.ToString
-        EtiPosiy.Text = sender.mouseposition.y.ToString
+        ' The event's position is in picture-box coordinates.
+        EtiPosix.Text = e.X.ToString
+        EtiPosiy.Text = e.Y.ToString
     End Sub
 
 
@@ -217,8 +217,9 @@ Public Class FrmGoodmann
     End Sub
 
     Private Sub OpzFleRot_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpzFleRot.Click
-        If sender.name = "EtiForma" And EtiForma.Text = "C" Then
+        If EtiForma.Text = "C" Then
             FattoreCq.Text = "1,000"
+            DatiLavoro.CoeffCq = 1
 
         End If
         Grafico.Refresh()
@@ -555,8 +556,8 @@ Public Class FrmGoodmann
         End If
         ' Draws a line with the Goodman slope through the working point, with intercept IncarA, up
         ' to the yield value divided by the safety factor. It is skipped for zero mean stress,
-        ' where PendeC would divide by zero.
-        If CkMedesimoGadoSicurezza.Checked And Not (TensMed = 0) Then
+        ' where PendeC would divide by zero, and when no safety factor was found.
+        If CkMedesimoGadoSicurezza.Checked And Not (TensMed = 0) And GradSicurezza > 0 Then
             tensrif = tensrif / GradSicurezza
             Dim PendeA, IncarA, PendeE, IncarE, PendeC As Single
             PendeA = (TensRifRottura - TorsAlterRidData) / TensRifRottura
@@ -626,6 +627,9 @@ Public Class FrmGoodmann
         GG.DrawString(TensRottura.ToString, FontB, Brushes.Black, RetStr, Stinga)
         RetStr.X = Xcor(TensSnerv) - (RetStr.Width / 2)
         GG.DrawString(TensSnerv.ToString, FontB, Brushes.Black, RetStr, Stinga)
+        For Each Risorsa As IDisposable In New IDisposable() {FontA, FontB, FontC, PencilBlu, PencilRed, Pencilchocolate, PencilDardGreen, PenND, PenBlack, Pencil2, PencilRed2, pencilRed3, Stinga}
+            Risorsa.Dispose()
+        Next
 
 
     End Sub
@@ -715,8 +719,11 @@ Public Class FrmGoodmann
             ObjStampa.Document = StampaDocumento
             ObjStampa.ShowDialog()
         Catch ex As Exception
-
+            MostraErrore(ex, "Stampa")
         End Try
+        ObjStampa.Dispose()
+        ObjAnteprima.Dispose()
+        CarattereStampa.Dispose()
     End Sub
     Private Sub StampaDocumento_StampaPagina(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Try
