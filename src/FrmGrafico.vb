@@ -82,6 +82,7 @@ Public Class FrmGrafico
 
         Select Case TipoGraf
             Case "H"
+                DisegnaGraficoHaigh(MyGraphics)
             Case "G"
                 DisegnaGraficoGoodMann(MyGraphics)
         End Select
@@ -120,6 +121,10 @@ Public Class FrmGrafico
         PennaNeraTratt.DashPattern = DimensioniTratteggio
         PennaNera3.Width = 3
         PennaRossa2.Width = 2
+
+        'definisce l'area in cui va a disegnare, spazio del mondo
+        B0 = 65
+        H0 = 150
 
         Dim AltPage As Integer = Grafico.Height
         Dim LarPage As Integer = Grafico.Width
@@ -206,10 +211,6 @@ Public Class FrmGrafico
         YGMin = 0
         YGMax = MaxY
 
-        'definisce l'area in cui va a disegnare, spazio del mondo
-        B0 = 65
-        H0 = 150
-
         DeltaX = 50
         DeltaY = 50
         ' The origin moves 50 px in from the left edge and 50 px up from the bottom. The Y flip
@@ -278,6 +279,8 @@ Public Class FrmGrafico
                 YA = TensSnerv / (1 + TensAmplitudLavoro / TensMedia)
             End If
             Dim XB As Single = YA * TensAmplitudLavoro / TensMedia
+            ' With no mean stress the ray is the amplitude axis, which meets the limit at Se.
+            If TensMedia = 0 Then XB = TensLimFatica
             Pt0 = {New Drawing.Point(Xcor(0, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(YA, TipoGrafico), Ycor(XB, TipoGrafico))}
             MyGraphics.DrawLines(PennaBlu, Pt0)
 
@@ -317,6 +320,9 @@ Public Class FrmGrafico
         drawRect.Width = 65
 
         MyGraphics.DrawString("σm", Font10, System.Drawing.Brushes.Black, drawRect, drawFormat)
+        For Each Risorsa As IDisposable In New IDisposable() {Font09, Font10, Font05, drawFormat}
+            Risorsa.Dispose()
+        Next
 
     End Sub
     Private Sub DisegnaGraficoGoodMann(ByRef e As Graphics)
@@ -345,6 +351,10 @@ Public Class FrmGrafico
         PennaNera4.Width = 3
         Dim PennaRossa2 As New Pen(Color.Red, 0)
         PennaRossa2.Width = 2
+
+        'definisce l'area in cui va a disegnare, spazio del mondo
+        B0 = 65
+        H0 = 65
 
         Dim AltPage As Integer = Grafico.Height
         Dim LarPage As Integer = Grafico.Width
@@ -428,11 +438,6 @@ Public Class FrmGrafico
         Dim XMin2 As Single = TensRottura * 1.1
         Dim Xmax2 As Single = -TensLimFatica * 1.2
         Dim Ymin2 As Single = TensRottura * 1.05
-
-        'definisce l'area in cui va a disegnare, spazio del mondo
-
-        B0 = 65
-        H0 = 65
 
         DeltaX = 50
         DeltaY = 50
@@ -550,6 +555,9 @@ Public Class FrmGrafico
 
         drawRect.X = Xcor(TensSnerv, TipoGrafico) - drawRect.Width / 2
         MyGraphics.DrawString(TensSnerv.ToString, Font10, System.Drawing.Brushes.Black, drawRect, drawFormat)
+        For Each Risorsa As IDisposable In New IDisposable() {Font09, Font10, Font05, PennaBlu, PennaRossa, PennaMarrone, PennaVerde, PennaNera1, PennaNera2, PennaNeraTratt, PennaNera4, PennaRossa2, drawFormat}
+            Risorsa.Dispose()
+        Next
 
     End Sub
     Private Sub DisegnaGraficoWohler(ByRef e As Graphics)
@@ -869,6 +877,9 @@ Public Class FrmGrafico
         drawRect.Width = 300
         drawRect.Height = 30
         MyGraphics.DrawString("Ampiezza tensione   σa", Font10, System.Drawing.Brushes.Black, drawRect, drawFormat)
+        For Each Risorsa As IDisposable In New IDisposable() {Font09, Font10, Font05, PennaBlu, PennaRossa, PennaVerdeScuro, PennaVerdeChiaro, PennaNera, PennaNera2, PennaMagenta, drawFormat}
+            Risorsa.Dispose()
+        Next
 
 
     End Sub
