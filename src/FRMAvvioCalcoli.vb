@@ -58,7 +58,7 @@ Friend Class FRMAvvioCalcoli
 
     End Sub
 
-    Private Sub AvvioGestioneSede_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub FRMAvvioCalcoli_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Try
             ' Str puts a space before non-negative numbers, so version 1.2 shows as "Versione  n.
             ' 1. 2". On failure the designer text stays.

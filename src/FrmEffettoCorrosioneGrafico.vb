@@ -28,7 +28,7 @@ Public Class FrmEffettoCorrosioneGrafico
 #End Region
 
   
-    Private Sub FrmEffettoSuperficieGrafico_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FrmEffettoCorrosioneGrafico_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         TxtAsseX.Focus()
     End Sub
 

@@ -77,7 +77,7 @@ Public Class FrmGoodmann
     End Sub
 
 
-    Private Sub FrmGrafico_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub FrmGoodmann_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         Grafico.Refresh()
     End Sub
 

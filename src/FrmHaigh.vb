@@ -218,7 +218,7 @@ Public Class FrmHaigh
 
     End Sub
 
-    Private Sub FrmGrafico_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub FrmHaigh_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         Me.Grafico.Refresh()
     End Sub
 

@@ -174,7 +174,7 @@ Public Class FrmWohler
     ''' Grafico is anchored on every side and the drawing scales to its current size, so a resize
     ''' needs a repaint.
     ''' </summary>
-    Private Sub FrmGrafico_ResizeEnd(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ResizeEnd
+    Private Sub FrmWohler_ResizeEnd(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ResizeEnd
         Grafico.Refresh()
     End Sub
 
