@@ -149,7 +149,7 @@ Public Class FrmGoodmann
         EtiCoefficienteRiduzione.Text = DatiLavoro.CoefficienteRiduzione.ToString("N2")
 
         Select Case e.KeyValue
-            Case 13
+            Case Keys.Enter
                 ' Enter is swallowed and moves focus on. From Kf it wraps back to the ultimate
                 ' strength field.
                 If Not e.Control Then ' Se è INVIO

@@ -62,7 +62,7 @@ Public Class FrmHaigh
         EtiNome = sender.name
 
         'comado fattore correttivo corrosione
-        If e.Control And (e.KeyCode = Keys.C Or e.KeyCode = Keys.C) And sender.name = "FattoreCc" Then
+        If e.Control And e.KeyCode = Keys.C And sender.name = "FattoreCc" Then
             'scelta quadro Effetto Corrosione
             FrmEffettoCorrosioneGrafico.EtiQuadro.Text = "3"
             FrmEffettoCorrosioneGrafico.TxtAsseX.Text = Me.MtxtRottura.Text
@@ -72,19 +72,19 @@ Public Class FrmHaigh
             FrmEffettoCorrosioneGrafico.ShowDialog()
             ' se ho salvato il nuovo coefficiente lo visualizzo
             Me.FattoreCc.Text = DatiLavoro.CoeffCc.ToString("0.###")
-        ElseIf e.Control And (e.KeyCode = Keys.D Or e.KeyCode = Keys.D) And sender.name = "FattoreCd" Then
+        ElseIf e.Control And e.KeyCode = Keys.D And sender.name = "FattoreCd" Then
             'scelta quadro Effetto dimensione
             FrmEffettoDimensioneGrafico.EtiQuadro.Text = "3"
             FrmEffettoDimensioneGrafico.ShowDialog()
             'gestito nel controllo fattore effetto se ho salvato il nuovo coefficiente lo visualizzo
             Me.FattoreCd.Text = DatiLavoro.CoeffCd.ToString
-        ElseIf e.Control And (e.KeyCode = Keys.S Or e.KeyCode = Keys.S) And sender.name = "FattoreCs" Then
+        ElseIf e.Control And e.KeyCode = Keys.S And sender.name = "FattoreCs" Then
             FrmEffettoSuperficieGrafico.EtiQuadro.Text = "3"
             FrmEffettoSuperficieGrafico.ShowDialog()
             'gestito nel controllo fattore effetto se ho salvato il nuovo coefficiente lo visualizzo
             Me.FattoreCs.Text = DatiLavoro.CoeffCs.ToString
 
-        ElseIf e.Control And (e.KeyCode = Keys.Q Or e.KeyCode = Keys.Q) And sender.name = "FattoreCq" Then
+        ElseIf e.Control And e.KeyCode = Keys.Q And sender.name = "FattoreCq" Then
             'scelta quadro Effetto tipo sezione
             FrmEffettoSezioneGrafico.EtiQuadro.Text = "3"
             FrmEffettoSezioneGrafico.ShowDialog()
@@ -96,7 +96,7 @@ Public Class FrmHaigh
         Select Case e.KeyValue
             ' Enter moves focus on and suppresses the key press; from FattoreKF focus wraps to
             ' MtxtRottura.
-            Case 13
+            Case Keys.Enter
                 If Not e.Control Then
                     e.SuppressKeyPress = True
                     If EtiNome = "FattoreKF" Then
@@ -126,11 +126,11 @@ Public Class FrmHaigh
         Dim StrAppoggio As String
         ' Runs only while the box has focus. Val reads a leading number with '.' as decimal point
         ' and gives 0 for other text, so the Catch seldom runs.
-        If CBool(CallByName(sender, "focused", CallType.Get)) Then
+        If sender.focused Then
             Try
                 MsgBar("", 0)
-                StrAppoggio = CallByName(sender, "Text", CallType.Get)
-                Select Case CallByName(sender, "name", CallType.Get)
+                StrAppoggio = sender.Text
+                Select Case sender.name
                     Case "FattoreCc"
                         DatiLavoro.CoeffCc = Val(StrAppoggio)
                     Case "FattoreCd"
@@ -156,7 +156,7 @@ Public Class FrmHaigh
 
     Private Sub CkCalcolaConCoefficienti_CheckedChanged(sender As Object, e As EventArgs) Handles CkCalcolaConCoefficienti.CheckedChanged, CKGradoSicurezzaEffettivo.CheckedChanged
         ' Effettivo is usable only while the coefficients are applied.
-        If CBool(CallByName(sender, "focused", CallType.Get)) = True Then
+        If sender.focused Then
             If CkCalcolaConCoefficienti.Checked = False Then
                 CKGradoSicurezzaEffettivo.Enabled = False
             Else
@@ -168,13 +168,13 @@ Public Class FrmHaigh
     End Sub
 
     Private Sub OpzTraCom_CheckedChanged(sender As Object, e As EventArgs) Handles OpzTraCom.CheckedChanged, OpzFleRot.CheckedChanged, OpzTorAlt.CheckedChanged, CKGradoSicurezzaEffettivo.CheckedChanged
-        If CBool(CallByName(sender, "focused", CallType.Get)) = True Then
+        If sender.focused Then
             Grafico.Refresh()
         End If
     End Sub
 
     Private Sub CkSmediaCostante_CheckedChanged(sender As Object, e As EventArgs) Handles CkSmediaCostante.CheckedChanged, OpzMinCostante.CheckedChanged, OpzRCostante.CheckedChanged, OpzMediaCostante.CheckedChanged, CkSminCostante.CheckedChanged, CkRCostante.CheckedChanged
-        If CBool(CallByName(sender, "focused", CallType.Get)) = True Then
+        If sender.focused Then
             Grafico.Refresh()
         End If
     End Sub
@@ -185,13 +185,13 @@ Public Class FrmHaigh
     ''' reach DatiLavoro or DatiMateriale here.
     ''' </summary>
     Private Sub ValoriLavoro_Materiale_TextChanged(sender As Object, e As EventArgs) Handles TxtMediaLavoro.TextChanged, TxtMassimaLavoro.TextChanged, TxtCicliFaticaLavoro.TextChanged, MtxtSnervamento.TextChanged, MtxtRottura.TextChanged, MtxtFatica.TextChanged
-        If CBool(CallByName(sender, "focused", CallType.Get)) Then
+        If sender.focused Then
             'evito giri ripetuti
-            Dim StrAppoggio As String = CStr(CallByName(sender, "text", CallType.Get))
+            Dim StrAppoggio As String = sender.text
             ' A box cleared or not numeric while typing reads as 0, as in the Wöhler window.
             If Not IsNumeric(StrAppoggio) Then StrAppoggio = "0"
 
-            Select Case CallByName(sender, "name", CallType.Get)
+            Select Case sender.name
                 Case "TxtMassimaLavoro"
                     DatiLavoro.TensioneMassima = CInt(StrAppoggio)
                 Case "TxtMediaLavoro"
@@ -223,7 +223,7 @@ Public Class FrmHaigh
     End Sub
 
     Private Sub AggiornaGrafico(sender As Object, e As EventArgs) Handles MtxtSnervamento.TextChanged, MtxtRottura.TextChanged, MtxtFatica.TextChanged
-        If CBool(CallByName(sender, "focused", CallType.Get)) Then
+        If sender.focused Then
             Grafico.Refresh()
         End If
     End Sub
@@ -771,7 +771,7 @@ Public Class FrmHaigh
             Return XGMin + XGLoc * (XValMin - XPunMin) / (XPunMax - XPunMin)
         Catch ex As Exception
             MostraErrore(ex, "")
-            Return False
+            Return 0
         End Try
     End Function
 
@@ -799,7 +799,7 @@ Public Class FrmHaigh
             Return YGMin + YGLoc * (YValMin - YPunMin) / (YPunMax - YPunMin)
         Catch ex As Exception
             MostraErrore(ex, "")
-            Return False
+            Return 0
         End Try
 
     End Function
