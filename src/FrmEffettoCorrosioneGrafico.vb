@@ -334,8 +334,7 @@ Public Class FrmEffettoCorrosioneGrafico
     Private Sub StampaDocumento_StampaPagina(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Try
             ' Creare un oggetto da stampare, il disegno
-            Dim gx As Graphics = e.Graphics
-            DisegnaGrafico(gx)
+            DisegnaGrafico(e.Graphics)
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")
         End Try

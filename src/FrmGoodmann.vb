@@ -86,9 +86,7 @@ Public Class FrmGoodmann
     ''' call.
     ''' </summary>
     Private Sub Grafico_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Grafico.Paint
-        Dim g As Graphics
-        g = e.Graphics
-        DisegnaGraficoGoodMann(g)
+        DisegnaGraficoGoodMann(e.Graphics)
     End Sub
 
     Private Sub AggiornaDisegno(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdDisegna.Click, MtxtSnervamento.TextChanged, MtxtRottura.TextChanged, MtxtFatica.TextChanged, MtxtMediaLavoro.TextChanged, MtxtMassimaLavoro.TextChanged
@@ -280,7 +278,7 @@ Public Class FrmGoodmann
     ''' Draws the whole diagram on g for both screen and print, and also fills the result labels.
     ''' Sizes always come from the Grafico control, so a printout keeps the on-screen pixel layout.
     ''' </summary>
-    Private Sub DisegnaGraficoGoodMann(ByRef g As Graphics)
+    Private Sub DisegnaGraficoGoodMann(ByRef GG As Graphics)
         Dim FontA As New Font("Arial", 9)
         Dim FontB As New Font("Arial", 10, FontStyle.Italic)
         Dim FontC As New Font("Arial", 5)
@@ -321,8 +319,6 @@ Public Class FrmGoodmann
         Dim h As Integer = altezza - H0          ' Acquisizioni delle dimensioni del Picture box per la stampa
         Dim b As Integer = ampiezza - B0
 
-        Dim GG As Graphics
-        GG = g
         ' Variabili di calcolo
         Dim k As Integer
         Dim Ang, TensMed, TensMax, TensMin, TensRottura, TensSnerv, LimFatica, x1, y1, x2, y2, x3, y3 As Single
@@ -727,9 +723,7 @@ Public Class FrmGoodmann
     End Sub
     Private Sub StampaDocumento_StampaPagina(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Try
-            Dim oGraphic As Graphics
-            oGraphic = e.Graphics
-            DisegnaGraficoGoodMann(oGraphic)
+            DisegnaGraficoGoodMann(e.Graphics)
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")
         End Try

@@ -76,9 +76,8 @@ Public Class FrmGrafico
         DisegnaRiquadri(e.Graphics, Tipogr)
     End Sub
 
-    Private Sub DisegnaGrafico(ByRef e As Graphics, TipoGraf As String)
+    Private Sub DisegnaGrafico(ByRef MyGraphics As Graphics, TipoGraf As String)
         '
-        Dim MyGraphics As Graphics = e
 
         Select Case TipoGraf
             Case "H"
@@ -91,8 +90,7 @@ Public Class FrmGrafico
     ''' Translating by 10 and shrinking by 20 gives the green frame a 10 px margin on every side.
     ''' The translation stays on this Graphics for the rest of the paint.
     ''' </summary>
-    Private Sub DisegnaRiquadri(ByRef e As Graphics, ByRef tipograf As String)
-        Dim MyGraphics As Graphics = e
+    Private Sub DisegnaRiquadri(ByRef MyGraphics As Graphics, ByRef tipograf As String)
         MyGraphics.TranslateTransform(10, 10)
         Dim Altezza As Integer = Grafico.Height - 20
         Dim Larghezza As Integer = Grafico.Width - 20
@@ -103,7 +101,7 @@ Public Class FrmGrafico
         MyGraphics.DrawRectangle(Pens.Green, Rect) 'mostra riquadro per disegno
 
     End Sub
-    Private Sub DisegnaGraficoHaigh(ByRef e As Graphics)
+    Private Sub DisegnaGraficoHaigh(ByRef MyGraphics As Graphics)
         '
         Dim Font09 As New Font("Arial", 9) 'Oggetto usato per determinazione dimensione scritte a seconda impostazioni
         Dim Font10 As New Font("Arial", 10, FontStyle.Italic) 'Oggetto usato per determinazione dimensione scritte a seconda impostazioni
@@ -131,7 +129,6 @@ Public Class FrmGrafico
         Dim MaxY As Integer = AltPage - H0
         Dim MaxX As Integer = LarPage - B0
 
-        Dim MyGraphics As Graphics = e
 
         Dim TipoGrafico As String = "N"
 
@@ -325,7 +322,7 @@ Public Class FrmGrafico
         Next
 
     End Sub
-    Private Sub DisegnaGraficoGoodMann(ByRef e As Graphics)
+    Private Sub DisegnaGraficoGoodMann(ByRef MyGraphics As Graphics)
         '
         Dim Font09 As New Font("Arial", 9) 'Oggetto usato per determinazione dimensione scritte a seconda impostazioni
         Dim Font10 As New Font("Arial", 10, FontStyle.Italic) 'Oggetto usato per determinazione dimensione scritte a seconda impostazioni
@@ -361,7 +358,6 @@ Public Class FrmGrafico
         Dim MaxY As Integer = AltPage - H0
         Dim MaxX As Integer = LarPage - B0
 
-        Dim MyGraphics As Graphics = e
 
         Dim TipoGrafico As String = "N"
 
@@ -560,7 +556,7 @@ Public Class FrmGrafico
         Next
 
     End Sub
-    Private Sub DisegnaGraficoWohler(ByRef e As Graphics)
+    Private Sub DisegnaGraficoWohler(ByRef MyGraphics As Graphics)
         '
         If VbAvvioFatica.DsMat.DatiCurveWohler.Rows.Count = 0 Then
             Exit Sub
@@ -605,7 +601,6 @@ Public Class FrmGrafico
         YGMin = 0
         YGMax = MaxY
 
-        Dim MyGraphics As Graphics = e
         MyGraphics.TranslateTransform(DeltaX, AltPage - DeltaY)
         MyGraphics.ScaleTransform(1, -1)
 

@@ -229,8 +229,7 @@ Public Class FrmHaigh
     End Sub
 
     Private Sub Grafico_Paint(sender As Object, e As PaintEventArgs) Handles Grafico.Paint
-        Dim g As Graphics = e.Graphics
-        DisegnaGrafico(g)
+        DisegnaGrafico(e.Graphics)
     End Sub
 
     ''' <summary>
@@ -240,13 +239,12 @@ Public Class FrmHaigh
     Private Function ControllaPosizionePunto(ByVal Punti() As System.Drawing.Point, ByVal Grafico As Graphics, ByVal TensAmpiezza As Integer, ByVal TensMedia As Integer) As Boolean
         Try
 
-            Dim myPoints() As System.Drawing.Point = Punti
             ' Creare il percorso grafico, dopo aver liberato quello della chiamata precedente.
             If Poligono IsNot Nothing Then Poligono.Dispose()
             If Regione IsNot Nothing Then Regione.Dispose()
             Poligono = New Drawing2D.GraphicsPath
             ' Aggiunge il poligono al percorso.
-            Poligono.AddPolygon(myPoints)
+            Poligono.AddPolygon(Punti)
             ' Definisce un oggetto Region dal percorso.
             Regione = New Region(Poligono)
 
@@ -264,7 +262,7 @@ Public Class FrmHaigh
         End Try
     End Function
     'Attenzione Variabili in byref
-    Private Sub DisegnaGrafico(ByRef Grafica As Graphics)
+    Private Sub DisegnaGrafico(ByRef Grf As Graphics)
         Dim StrDialogo As String = ""
         MsgBar("", 0)
 
@@ -310,7 +308,6 @@ Public Class FrmHaigh
         Dim HGLoc As Integer = HGraf - H0
         Dim LGLoc As Integer = LGraf - B0
 
-        Dim Grf As Graphics = Grafica
         Dim TensMedia As Single = DatiLavoro.TensioneMedia
         Dim SigmaMax As Single = DatiLavoro.TensioneMassima
         Dim SigmaMin As Single = DatiLavoro.TensioneMinima
@@ -849,8 +846,7 @@ Public Class FrmHaigh
 
     Private Sub StampaDocumento_StampaPagina(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         Try
-            Dim g As Graphics = e.Graphics
-            DisegnaGrafico(g)
+            DisegnaGrafico(e.Graphics)
 
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")

@@ -228,9 +228,7 @@ Public Class FrmWohler
             Dim Testo As String
             Try
 
-                Dim S As String = ""
-                Dim N As Short = 0
-                MsgBar(S, N)
+                MsgBar("", 0)
                 Testo = sender.Text
                 Select Case sender.name
                     Case "FattoreCc"
@@ -245,9 +243,7 @@ Public Class FrmWohler
                         DatiLavoro.CoeffKf = Val(Testo)
                 End Select
             Catch ex As Exception
-                Dim S As String = "Errore nei dati"
-                Dim N As Short = 0
-                MsgBar(S, N)
+                MsgBar("Errore nei dati", 0)
             End Try
             ' The label is also bound to DatiCalcolati.CoefficienteRiduzione, so the next paint
             ' replaces this text with the N3-formatted value.
@@ -340,7 +336,7 @@ Public Class FrmWohler
     ''' Width and Height, so a printed page gets the screen layout. The origin is moved to (DeltaX,
     ''' height − DeltaY) and Y is flipped, so plot Y grows upward inside a GWd × GHt frame.
     ''' </summary>
-    Private Sub DisegnaGrafico(ByRef e As System.Drawing.Graphics)
+    Private Sub DisegnaGrafico(ByRef g As System.Drawing.Graphics)
 
         ' Rows exist only after AggiornaDatiCurveWohler passed its checks in its latest run. That
         ' run also sized PuntiAsseY, so the axis arrays below match the curves.
@@ -400,7 +396,6 @@ Public Class FrmWohler
         XGMax = GWd
         YGMin = 0
         YGMax = GHt
-        Dim g As System.Drawing.Graphics = e
         g.TranslateTransform(DeltaX, GrafHt - DeltaY)
         g.ScaleTransform(1, -1)
         Dim PP1 As New System.Drawing.Point(0, 0)
@@ -621,9 +616,7 @@ Public Class FrmWohler
                 Try
                     g.DrawLines(PenLavoro, PPCurve)
                 Catch ex As Exception
-                    Dim S As String = "Errore nei dati di disegno"
-                    Dim N As Short = 0
-                    MsgBar(S, N)
+                    MsgBar("Errore nei dati di disegno", 0)
                 End Try
             End If
         End If
@@ -1006,9 +999,7 @@ Public Class FrmWohler
     End Sub
     Private Sub StampaDocumento_StampaPagina(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Try
-            Dim g As System.Drawing.Graphics
-            g = e.Graphics
-            DisegnaGrafico(g)
+            DisegnaGrafico(e.Graphics)
 
         Catch ex As Exception
             MostraErrore(ex, "Stampa Effetto dimensionale")
