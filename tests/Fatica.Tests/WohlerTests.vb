@@ -14,6 +14,7 @@ Public Class WohlerTests
         Inizio.
             DalMenu(Function(f) f.MnuWohler).
             Su(Of FrmWohler)(Sub(f)
+                                 f.Grafico.Refresh()
                                  DaTensione = f.EtiTensAmpiezzaLavoro.Text
                                  Cicli = f.EtiNumCicliFaticaLavoro.Text
                                  A = f.EtiCoeffA.Text
