@@ -511,11 +511,10 @@ Public Class FrmWohler
 
             Dim drCalcolati As DataRow
             Dim TensMedia, TensAmp As Single
-            ' The working curves place their knee at 1000 cycles, the same count used as
-            ' NumCicliOligo in the calculation.
-            Dim N50000 As Integer = 1000
+            ' The working curves place their knee at 1000 cycles, as the calculation does.
+            Dim NumCicliOligo As Integer = 1000
             Dim CoeffALav, CoeffCLav As Double
-            Dim TensLimiteFatica As Single
+            Dim NumCicliFatica As Single
 
             drCalcolati = DsMat.DatiCalcolati.Rows(0)
 
@@ -525,9 +524,8 @@ Public Class FrmWohler
             CoeffCLav = drCalcolati.Item("CoeffCLav")
             Dim CoeffAOligo As Double = drCalcolati.Item("CoeffAOligoLav")
             Dim CoeffCOligo As Double = drCalcolati.Item("CoeffCOligoLav")
-            ' Holds the cycle count read from NumCicliFatica. It is the X of the plateau start,
-            ' not a stress.
-            TensLimiteFatica = drCalcolati.Item("NumCicliFatica")
+            ' The cycle count where the plateau starts.
+            NumCicliFatica = drCalcolati.Item("NumCicliFatica")
             If TensMedia >= 0 Then      ' per tensione media negativa non disegna 
                 If Tipo = "N" Then
                     Dim PPCurve(22) As Point
@@ -548,12 +546,12 @@ Public Class FrmWohler
                     Dim PPCurve(3) As Point
                     PPCurve(0).X = Xcor(PuntiAsseX.Min, Tipo)
                     PPCurve(0).Y = Ycor(CoeffAOligo * PuntiAsseX.Min ^ (-CoeffCOligo), Tipo)
-                    PPCurve(1).X = Xcor(N50000, Tipo)
-                    PPCurve(1).Y = Ycor(CoeffALav * N50000 ^ (-CoeffCLav), Tipo)
-                    PPCurve(2).X = Xcor(TensLimiteFatica, Tipo)
-                    PPCurve(2).Y = Ycor(CoeffALav * TensLimiteFatica ^ (-CoeffCLav), Tipo)
+                    PPCurve(1).X = Xcor(NumCicliOligo, Tipo)
+                    PPCurve(1).Y = Ycor(CoeffALav * NumCicliOligo ^ (-CoeffCLav), Tipo)
+                    PPCurve(2).X = Xcor(NumCicliFatica, Tipo)
+                    PPCurve(2).Y = Ycor(CoeffALav * NumCicliFatica ^ (-CoeffCLav), Tipo)
                     PPCurve(3).X = Xcor(PuntiAsseX.Max * 0.95, Tipo)
-                    PPCurve(3).Y = Ycor(CoeffALav * TensLimiteFatica ^ (-CoeffCLav), Tipo)
+                    PPCurve(3).Y = Ycor(CoeffALav * NumCicliFatica ^ (-CoeffCLav), Tipo)
                     g.DrawLines(PenStByl, PPCurve)
                 End If
             End If
@@ -585,12 +583,12 @@ Public Class FrmWohler
                         Dim PPCurve(3) As Point
                         PPCurve(0).X = Xcor(PuntiAsseX.Min, Tipo)
                         PPCurve(0).Y = Ycor(CoeffAOligo * PuntiAsseX.Min ^ (-CoeffCOligo), Tipo)
-                        PPCurve(1).X = Xcor(N50000, Tipo)
-                        PPCurve(1).Y = Ycor(CoeffACoeff * N50000 ^ (-CoeffCCoeff), Tipo)
-                        PPCurve(2).X = Xcor(TensLimiteFatica, Tipo)
-                        PPCurve(2).Y = Ycor(CoeffACoeff * TensLimiteFatica ^ (-CoeffCCoeff), Tipo)
+                        PPCurve(1).X = Xcor(NumCicliOligo, Tipo)
+                        PPCurve(1).Y = Ycor(CoeffACoeff * NumCicliOligo ^ (-CoeffCCoeff), Tipo)
+                        PPCurve(2).X = Xcor(NumCicliFatica, Tipo)
+                        PPCurve(2).Y = Ycor(CoeffACoeff * NumCicliFatica ^ (-CoeffCCoeff), Tipo)
                         PPCurve(3).X = Xcor(PuntiAsseX.Max * 0.95, Tipo)
-                        PPCurve(3).Y = Ycor(CoeffACoeff * TensLimiteFatica ^ (-CoeffCCoeff), Tipo)
+                        PPCurve(3).Y = Ycor(CoeffACoeff * NumCicliFatica ^ (-CoeffCCoeff), Tipo)
                         g.DrawLines(PenMagenta, PPCurve)
                     End If
                 End If
@@ -726,7 +724,7 @@ Public Class FrmWohler
         Dim TensRottura As Single = DatiMateriale.TensioneRottura
         Dim TensFatica As Single = DatiMateriale.TensioneLimitefatica
         Dim TensSnerv As Single = DatiMateriale.TensioneSnervamento
-        Dim TensLimiteFatica As Single = DatiMateriale.NumeroCicliFatica
+        Dim NumCicliFatica As Single = DatiMateriale.NumeroCicliFatica
         Dim Tens, TensMaxLimite As Single
         Dim i As Integer
         Dim AggiungiTens As Single
@@ -755,11 +753,11 @@ Public Class FrmWohler
             unDatarow.Item("TensAmpiezzaFatica") = AggiungiTens
             ' A zero fatigue-limit cycle count falls back to 2,000,000. The variable keeps that
             ' value for the remaining rows.
-            If TensLimiteFatica = 0 Then
-                TensLimiteFatica = 2000000
+            If NumCicliFatica = 0 Then
+                NumCicliFatica = 2000000
                 MsgBox("Attenzione")
             End If
-            unDatarow.Item("NumCicliFatica") = TensLimiteFatica
+            unDatarow.Item("NumCicliFatica") = NumCicliFatica
             Dim NumCicliOligo = 1000
             Dim TensAmpOligo As Single = CalcolaLimiteOligociclico(TensRottura, Tens)
 
@@ -768,10 +766,10 @@ Public Class FrmWohler
             Dim CoeffA, Coeffc As Double
 
             ' The curve σa = A·N^−C is fitted through (NumCicliOligo, TensAmpOligo) and
-            ' (TensLimiteFatica, AggiungiTens). The two stresses are passed in the reverse order
+            ' (NumCicliFatica, AggiungiTens). The two stresses are passed in the reverse order
             ' of their cycle counts, and the next call keeps the same pairing. For example, 480
             ' MPa at 1000 and 250 MPa at 2,000,000 give C ≈ 0.0858 and A ≈ 868.
-            Call CalcolaCostantiWohler(CoeffA, Coeffc, TensAmpOligo, AggiungiTens, TensLimiteFatica, NumCicliOligo, 0)
+            Call CalcolaCostantiWohler(CoeffA, Coeffc, TensAmpOligo, AggiungiTens, NumCicliFatica, NumCicliOligo, 0)
 
             unDatarow.Item("CoeffA") = CoeffA
             unDatarow.Item("CoeffC") = Coeffc
@@ -813,7 +811,7 @@ Public Class FrmWohler
     ''' 300 − 100 gives 200 MPa.
     ''' </summary>
     Private Function AggiornaDatiCurveCalcolo() As Boolean
-        Dim TensRottura, TensFatica, TensSnerv, TensLimiteFatica As Single
+        Dim TensRottura, TensFatica, TensSnerv, NumCicliFatica As Single
         Dim NumCicliOligo As Integer
         Dim NumCicliLavoro As Single
         Dim CoeffA, Coeffc, CoeffC2, CoeffA2 As Double
@@ -830,7 +828,7 @@ Public Class FrmWohler
         TensRottura = DatiMateriale.TensioneRottura
         TensFatica = DatiMateriale.TensioneLimitefatica
         TensSnerv = DatiMateriale.TensioneSnervamento
-        TensLimiteFatica = DatiMateriale.NumeroCicliFatica
+        NumCicliFatica = DatiMateriale.NumeroCicliFatica
         ' predispone dati lavoro 
         NumCicliLavoro = DatiLavoro.NumeroCicliLavoro
         TensMassima = DatiLavoro.TensioneMassima
@@ -843,7 +841,7 @@ Public Class FrmWohler
         TensAmpiezzaFaticaLavoro = LimiteFaticaGoodmann(TensRottura, TensFatica, TensMedia)
         NumCicliOligo = 1000
         TensAmpiezzaOligoLavoro = CalcolaLimiteOligociclico(TensRottura, TensMedia)
-        CalcolaCostantiWohler(CoeffA, Coeffc, TensAmpiezzaOligoLavoro, TensAmpiezzaFaticaLavoro, TensLimiteFatica, NumCicliOligo, 0)
+        CalcolaCostantiWohler(CoeffA, Coeffc, TensAmpiezzaOligoLavoro, TensAmpiezzaFaticaLavoro, NumCicliFatica, NumCicliOligo, 0)
         CalcolaCostantiWohler(CoeffA2, CoeffC2, TensRottura, TensAmpiezzaOligoLavoro, NumCicliOligo, 1, 0)
         Dim CoefficienteRiduzione As Single = DatiLavoro.CoefficienteRiduzione
         Dim CoeffAC As Double = 0
@@ -851,7 +849,7 @@ Public Class FrmWohler
         ' The reduced curve keeps the low-cycle point but ends at the Goodman amplitude × the
         ' reduction factor, for example 250 × 0.6 = 150 MPa.
         Dim TensLimiteFatica2 As Single = TensAmpiezzaFaticaLavoro * CoefficienteRiduzione
-        CalcolaCostantiWohler(CoeffAC, Coeffcc, TensAmpiezzaOligoLavoro, TensLimiteFatica2, TensLimiteFatica, NumCicliOligo, 0)
+        CalcolaCostantiWohler(CoeffAC, Coeffcc, TensAmpiezzaOligoLavoro, TensLimiteFatica2, NumCicliFatica, NumCicliOligo, 0)
         ' bisogna calcolare i nuovi coefficienti della retta 
         If CkCalcolaConCoefficienti.Checked Then
             If OptTensione.Checked And TensMassima > 0 Then
@@ -879,9 +877,9 @@ Public Class FrmWohler
         Dim spiega As String = ""
 
         '  messaggi 
-        If NumCicliLavoro > TensLimiteFatica Then
+        If NumCicliLavoro > NumCicliFatica Then
             spiega = "Tensione inferiore al limite di fatica - Vita Infinita"
-            NumCicliLavoro = TensLimiteFatica
+            NumCicliLavoro = NumCicliFatica
         ElseIf TensMassima > TensRottura Then
             spiega = "Tensione maggiore della tensione di rottura"
         End If
@@ -903,7 +901,7 @@ Public Class FrmWohler
         ' DataRow name lookup falls back to a case-insensitive match.
         unDatarow.Item("NumCiclilavoro") = NumCicliLavoro
         unDatarow.Item("NumCicliOligo") = NumCicliOligo
-        unDatarow.Item("NumCicliFatica") = TensLimiteFatica
+        unDatarow.Item("NumCicliFatica") = NumCicliFatica
         unDatarow.Item("CoefficienteRiduzione") = CoefficienteRiduzione
         unDatarow.Item("TensAmpiezzaFaticaLavoroEf") = TensLimiteFatica2
         unDatarow.Item("CoeffALavEf") = CoeffAC
@@ -1126,7 +1124,7 @@ Public Class FrmWohler
     Private Function AbakCalcolaTensioni() As Boolean
         ' calcola solo le tensioni se i numero cicli e tensione media sono impostati
         'ignora il parametro OpzioneTensioneMassima
-        Dim TensRottura, TensFatica, TensSnerv, TensLimiteFatica As Single
+        Dim TensRottura, TensFatica, TensSnerv, NumCicliFatica As Single
         Dim NumCicliOligo As Integer
         Dim NumCicliLavoro As Single
         Dim CoeffA, Coeffc, CoeffC2, CoeffA2 As Double
@@ -1139,7 +1137,7 @@ Public Class FrmWohler
         TensRottura = DatiMateriale.TensioneRottura
         TensFatica = DatiMateriale.TensioneLimitefatica
         TensSnerv = DatiMateriale.TensioneSnervamento
-        TensLimiteFatica = DatiMateriale.NumeroCicliFatica
+        NumCicliFatica = DatiMateriale.NumeroCicliFatica
         NumCicliLavoro = DatiLavoro.NumeroCicliLavoro
         TensMassima = DatiLavoro.TensioneMassima
         TensMedia = DatiLavoro.TensioneMedia
@@ -1158,7 +1156,7 @@ Public Class FrmWohler
         NumCicliOligo = 1000
         TensAmpiezzaOligoLavoro = CalcolaLimiteOligociclico(TensRottura, TensMedia)
 
-        CalcolaCostantiWohler(CoeffA, Coeffc, TensAmpiezzaOligoLavoro, TensAmpiezzaFaticaLavoro, TensLimiteFatica, NumCicliOligo, 0)
+        CalcolaCostantiWohler(CoeffA, Coeffc, TensAmpiezzaOligoLavoro, TensAmpiezzaFaticaLavoro, NumCicliFatica, NumCicliOligo, 0)
         CalcolaCostantiWohler(CoeffA2, CoeffC2, TensRottura, TensAmpiezzaOligoLavoro, NumCicliOligo, 1, 0)
         ' intervengono i coefficienti
         Dim CdFatt, CcFatt, CqFatt, CsFatt, KfFatt As Single
@@ -1189,7 +1187,7 @@ Public Class FrmWohler
         Dim Coeffcc As Double = 0
         ' azzera per salvare i valori della normale
         'op 1 calcola A e C della retta due in base alla tensione ampiezza lavoro ridotta
-        CalcolaCostantiWohler(CoeffAC, Coeffcc, TensAmpiezzaOligoLavoro, TensLimiteFatica2, TensLimiteFatica, NumCicliOligo, 0)
+        CalcolaCostantiWohler(CoeffAC, Coeffcc, TensAmpiezzaOligoLavoro, TensLimiteFatica2, NumCicliFatica, NumCicliOligo, 0)
 
         ' bisogna calcolare i nuovi coefficienti della retta 
         If CkCalcolaConCoefficienti.Checked Then
@@ -1211,8 +1209,8 @@ Public Class FrmWohler
             End If
         End If
         ' Capped at the fatigue-limit cycles, without writing any explanation text.
-        If NumCicliLavoro > TensLimiteFatica Then
-            NumCicliLavoro = TensLimiteFatica
+        If NumCicliLavoro > NumCicliFatica Then
+            NumCicliLavoro = NumCicliFatica
         End If
         ' predispone datatable dati calcolati 
 
@@ -1231,7 +1229,7 @@ Public Class FrmWohler
         unDatarow.Item("CoeffCOligoLav") = CoeffC2
         unDatarow.Item("NumCiclilavoro") = NumCicliLavoro
         unDatarow.Item("NumCicliOligo") = NumCicliOligo
-        unDatarow.Item("NumCicliFatica") = TensLimiteFatica
+        unDatarow.Item("NumCicliFatica") = NumCicliFatica
         unDatarow.Item("CoefficienteRiduzione") = coefficienteRiduzione
 
         unDatarow.Item("TensAmpiezzaFaticaLavoroEf") = TensLimiteFatica2
