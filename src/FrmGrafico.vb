@@ -178,21 +178,21 @@ Public Class FrmGrafico
         Dim TensSnervPsi As Single = TensSnerv / 0.84
         Dim TensFaticaPsi As Single = TensLimFatica / 0.84
         Dim TensFaticaCorrPsiMedio As Single = TensFaticaPsi * Cts
-        Dim PSOINuovo As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaPsi) / (TensRotturaPsi - TensFaticaPsi)
-        Dim PSOCorrpsiMInuovo As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaCorrPsiMedio) / (TensRotturaPsi - TensFaticaCorrPsiMedio)
+        Dim TensRotturaPsiPunto1 As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaPsi) / (TensRotturaPsi - TensFaticaPsi)
+        Dim TensRotturaPsiPunto2 As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaCorrPsiMedio) / (TensRotturaPsi - TensFaticaCorrPsiMedio)
         Dim TensRotturaCoperturaAlternata As Single = TensRottura * 0.52 / 0.84
         Dim TensSnervCoperturaAlternata As Single = TensSnerv * 0.52 / 0.84
         Dim TensFaticaCoperturaAlternata As Single = TensLimFatica * 0.52 / 0.84
         '
         'Calcolo dell'intersezione dal prolungamento del segmento di correzione del limite di fatica (con Goodmann)
-        Dim PuntoTeoricoDiIntOsos As Single = (TensLimFatica - TensSnerv) / (TensLimFatica / TensRottura - 1)
+        Dim XPuntoA As Single = (TensLimFatica - TensSnerv) / (TensLimFatica / TensRottura - 1)
         '
         'Calcolo dell'intersezione con l'asse delle ascisse
-        Dim NorminuovoMedAdmReversed As Single = -PuntoTeoricoDiIntOsos + TensSnerv
+        Dim YPuntoA As Single = -XPuntoA + TensSnerv
         ' Point (Se - Sy, Se), where the yield line for negative mean stress meets the horizontal
         ' line at Se. The example values give (-150, 250).
-        Dim DeltayCorrOsos As Single = TensLimFatica - TensSnerv
-        Dim DeltaxCorrOssi As Single = TensLimFatica
+        Dim XPuntoC As Single = TensLimFatica - TensSnerv
+        Dim YPuntoC As Single = TensLimFatica
 
         '
         PuntiAsseX = {-TensRottura * 1.1, TensRottura * 1.1}
@@ -240,12 +240,12 @@ Public Class FrmGrafico
         MyGraphics.DrawLines(PennaRossa, Pt0)
 
         ' Yield line Sa = Sy - |Sm| between the two corners, passing through (0, Sy).
-        Pt0 = {New Drawing.Point(Xcor(DeltayCorrOsos, TipoGrafico), Ycor(DeltaxCorrOssi, TipoGrafico)), New Drawing.Point(Xcor(0, TipoGrafico), Ycor(TensSnerv, TipoGrafico)), New Drawing.Point(Xcor(PuntoTeoricoDiIntOsos, TipoGrafico), Ycor(NorminuovoMedAdmReversed, TipoGrafico))}
+        Pt0 = {New Drawing.Point(Xcor(XPuntoC, TipoGrafico), Ycor(YPuntoC, TipoGrafico)), New Drawing.Point(Xcor(0, TipoGrafico), Ycor(TensSnerv, TipoGrafico)), New Drawing.Point(Xcor(XPuntoA, TipoGrafico), Ycor(YPuntoA, TipoGrafico))}
         MyGraphics.DrawLines(PennaRossa, Pt0)
 
         ' Limit outline: yield on both sides, horizontal at Se for compressive mean, and the
         ' Goodman line from (0, Se) to the right corner.
-        Pt0 = {New Drawing.Point(Xcor(-TensSnerv, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(DeltayCorrOsos, TipoGrafico), Ycor(DeltaxCorrOssi, TipoGrafico)), New Drawing.Point(Xcor(0, TipoGrafico), Ycor(TensLimFatica, TipoGrafico)), New Drawing.Point(Xcor(PuntoTeoricoDiIntOsos, TipoGrafico), Ycor(NorminuovoMedAdmReversed, TipoGrafico)), New Drawing.Point(Xcor(TensSnerv, TipoGrafico), Ycor(0, TipoGrafico))}
+        Pt0 = {New Drawing.Point(Xcor(-TensSnerv, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(XPuntoC, TipoGrafico), Ycor(YPuntoC, TipoGrafico)), New Drawing.Point(Xcor(0, TipoGrafico), Ycor(TensLimFatica, TipoGrafico)), New Drawing.Point(Xcor(XPuntoA, TipoGrafico), Ycor(YPuntoA, TipoGrafico)), New Drawing.Point(Xcor(TensSnerv, TipoGrafico), Ycor(0, TipoGrafico))}
         MyGraphics.DrawLines(PennaNera3, Pt0)
 
         'Carico di lavoro se positivo m>0
@@ -259,7 +259,7 @@ Public Class FrmGrafico
             ' the yield line Sy - Sm applies instead. Example: mean 300 > 257.14 gives 400 - 300 =
             ' 100.
             Dim YY As Single = (-TensLimFatica / TensRottura * TensMedia) + TensLimFatica
-            If XX > PuntoTeoricoDiIntOsos Then
+            If XX > XPuntoA Then
                 YY = -XX + TensSnerv
             End If
 
@@ -268,29 +268,29 @@ Public Class FrmGrafico
 
             Dim Ascissadisalto As Single = (TensMin) / TensMax
             ' Mean stress where the ray from the origin through the working point (slope Sa/Sm)
-            ' meets the Goodman line; XB is the matching amplitude. Example: Sa 50 and Sm 100
-            ' (slope 0.5) give 250/(0.5 + 0.4167) = 272.7. That is past the corner, so the yield
-            ' form 400/1.5 = 266.7 is used.
-            Dim YA As Single = TensLimFatica / ((TensAmplitudLavoro / TensMedia) + (TensLimFatica / TensRottura))
-            If YA > PuntoTeoricoDiIntOsos Then
-                YA = TensSnerv / (1 + TensAmplitudLavoro / TensMedia)
+            ' meets the Goodman line; YRCostante is the matching amplitude. Example: Sa 50 and
+            ' Sm 100 (slope 0.5) give 250/(0.5 + 0.4167) = 272.7. That is past the corner, so the
+            ' yield form 400/1.5 = 266.7 is used.
+            Dim XRCostante As Single = TensLimFatica / ((TensAmplitudLavoro / TensMedia) + (TensLimFatica / TensRottura))
+            If XRCostante > XPuntoA Then
+                XRCostante = TensSnerv / (1 + TensAmplitudLavoro / TensMedia)
             End If
-            Dim XB As Single = YA * TensAmplitudLavoro / TensMedia
+            Dim YRCostante As Single = XRCostante * TensAmplitudLavoro / TensMedia
             ' With no mean stress the ray is the amplitude axis, which meets the limit at Se.
-            If TensMedia = 0 Then XB = TensLimFatica
-            Pt0 = {New Drawing.Point(Xcor(0, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(YA, TipoGrafico), Ycor(XB, TipoGrafico))}
+            If TensMedia = 0 Then YRCostante = TensLimFatica
+            Pt0 = {New Drawing.Point(Xcor(0, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(XRCostante, TipoGrafico), Ycor(YRCostante, TipoGrafico))}
             MyGraphics.DrawLines(PennaBlu, Pt0)
 
             ' Line of slope 1 starting at (Sm - Sa, 0) and passing through the working point. It
             ' meets the Goodman line at (Se + Sm - Sa)/(1 + Se/Su), or the yield line at (Sy + Sm
             ' - Sa)/2 past the corner. Example: Sm 100 and Sa 50 give 300/1.4167 = 211.8, which is
-            ' below 257.14 and so kept, and VarY2 = 161.8.
-            Dim VarY1 As Single = ((TensLimFatica + TensMedia - TensAmplitudLavoro) / (1 + TensLimFatica / TensRottura))
-            If VarY1 > PuntoTeoricoDiIntOsos Then
-                VarY1 = ((TensSnerv + TensMedia - TensAmplitudLavoro) / 2)
+            ' below 257.14 and so kept, and YSminCostante = 161.8.
+            Dim XSminCostante As Single = ((TensLimFatica + TensMedia - TensAmplitudLavoro) / (1 + TensLimFatica / TensRottura))
+            If XSminCostante > XPuntoA Then
+                XSminCostante = ((TensSnerv + TensMedia - TensAmplitudLavoro) / 2)
             End If
-            Dim VarY2 As Single = VarY1 + TensAmplitudLavoro - TensMedia
-            Pt0 = {New Drawing.Point(Xcor(TensMedia - TensAmplitudLavoro, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(VarY1, TipoGrafico), Ycor(VarY2, TipoGrafico))}
+            Dim YSminCostante As Single = XSminCostante + TensAmplitudLavoro - TensMedia
+            Pt0 = {New Drawing.Point(Xcor(TensMedia - TensAmplitudLavoro, TipoGrafico), Ycor(0, TipoGrafico)), New Drawing.Point(Xcor(XSminCostante, TipoGrafico), Ycor(YSminCostante, TipoGrafico))}
             MyGraphics.DrawLines(PennaMarrone, Pt0)
 
         End If
@@ -403,8 +403,8 @@ Public Class FrmGrafico
         Dim TensSnervPsi As Single = TensSnerv / 0.84
         Dim TensFaticaPsi As Single = TensLimFatica / 0.84
         Dim TensFaticaCorrPsiMedio As Single = TensFaticaPsi * Cts
-        Dim PSOINuovo As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaPsi) / (TensRotturaPsi - TensFaticaPsi)
-        Dim PSOCorrpsiMInuovo As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaCorrPsiMedio) / (TensRotturaPsi - TensFaticaCorrPsiMedio)
+        Dim TensRotturaPsiPunto1 As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaPsi) / (TensRotturaPsi - TensFaticaPsi)
+        Dim TensRotturaPsiPunto2 As Single = TensRotturaPsi * (TensSnervPsi - TensFaticaCorrPsiMedio) / (TensRotturaPsi - TensFaticaCorrPsiMedio)
         Dim TensRotturaCopertura As Single = TensRottura * 0.52 / 0.84
         Dim TensSnervCopertura As Single = TensSnerv * 0.52 / 0.84
         Dim TensFaticaCopertura As Single = TensLimFatica * 0.52 / 0.84
@@ -685,7 +685,7 @@ Public Class FrmGrafico
                 ' The exponent is 1/23, so 23 successive multiplications by Passo reach XGMax -
                 ' XGMin - 1. The pixel positions grow geometrically, which puts more points at the
                 ' left where the curve is steep. Example: a range of 1025 gives Passo ≈ 1.352.
-                Dim Passo As Double = System.Math.Pow(VbAvvioFatica.XGMax - VbAvvioFatica.XGMin - 1, (0.043478260869565216))
+                Dim Passo As Double = System.Math.Pow(VbAvvioFatica.XGMax - VbAvvioFatica.XGMin - 1, 1 / 23)
                 Dim Punti1Xcalcolo As Single = Passo
 
                 For i = 0 To 22 Step 1
@@ -744,7 +744,7 @@ Public Class FrmGrafico
 
             TensRottura = calcrow("TensRottura")
             NumCicliFatica = calcrow("NumCicliFatica")
-            NumCicliFaticaRif = Val(Replace(2000000, ",", "."))
+            NumCicliFaticaRif = 2000000
             TensMassimaLavoro = calcrow("TensMassimaLavoro")
             TensMediaLavoro = calcrow("TensMediaLavoro")
             TensAmpiezzaFaticaLavoro = calcrow("TensAmpiezzaFaticaLavoro")
@@ -763,7 +763,7 @@ Public Class FrmGrafico
                 '
                 If TipoGraf = "N" Then 'grafico normale
                     Dim Punti1(0 To 22) As Drawing.Point
-                    Dim Passo As Double = System.Math.Pow(VbAvvioFatica.XGMax - VbAvvioFatica.XGMin - 1, (0.043478260869565216))
+                    Dim Passo As Double = System.Math.Pow(VbAvvioFatica.XGMax - VbAvvioFatica.XGMin - 1, 1 / 23)
                     Dim Punti1Xcalcolo As Single = Passo
 
                     For i = 0 To 22 Step 1
