@@ -108,20 +108,20 @@ Public Class FrmEffettoCorrosioneGrafico
         Dim MarginYG As Integer = 50
         Dim AltezzaGraph As Integer = GraficoEffetto.Height
         Dim LarghezzaGraph As Integer = GraficoEffetto.Width
-        Dim AltezzaGraficoMolle As Integer = AltezzaGraph - MarginY
-        Dim LarghezzaGraficoMolle As Integer = LarghezzaGraph - MarginX
+        Dim AltezzaNettaGrafico As Integer = AltezzaGraph - MarginY
+        Dim LarghezzaNettaGrafico As Integer = LarghezzaGraph - MarginX
         Dim Xmin As Single = PuntiAsseX.Min
         Dim Xmax As Single = PuntiAsseX.Max
         Dim Ymin As Single = PuntiAsseY.Min
         Dim Ymax As Single = PuntiAsseY.Max
 
         XGMin = 0
-        XGMax = LarghezzaGraficoMolle
+        XGMax = LarghezzaNettaGrafico
         YGMin = 0
-        YGMax = AltezzaGraficoMolle
+        YGMax = AltezzaNettaGrafico
         'mi devo calcolare il blocco che rende disegnabile il diagramma
         Dim RapApect As Single = AltezzaGraph / LarghezzaGraph
-        Dim ScalaY As Double = XGMax / (PuntiAsseX.Max - PuntiAsseX.Min)
+        Dim ScalaX As Double = XGMax / (PuntiAsseX.Max - PuntiAsseX.Min)
         With e
             ' Puts the origin 50 units in from the bottom-left and flips Y upward. The text
             ' section below flips it back, so text Y positions are negated there.
@@ -129,7 +129,7 @@ Public Class FrmEffettoCorrosioneGrafico
             .ScaleTransform(1, -1)
             ' disegno solo il quadrato
             Dim Punto1 As New Point(0, 0)
-            Dim Punto2 As New Point(LarghezzaGraficoMolle, AltezzaGraficoMolle)
+            Dim Punto2 As New Point(LarghezzaNettaGrafico, AltezzaNettaGrafico)
             Dim Rettangolo As New Rectangle(Punto1, Punto2)
             .DrawRectangle(Pens.Green, Rettangolo)
 
@@ -302,7 +302,7 @@ Public Class FrmEffettoCorrosioneGrafico
 #Region "STAMPA"
 
     Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
-        Dim ClsPrintPreviewDialogSelectPrinter As New ClsPrintPreviewDialogSelectPrinter
+        Dim DlgStampaSelezionaStampante As New ClsPrintPreviewDialogSelectPrinter
         Dim prevDlg As New PrintPreviewDialog
         Dim fontPrinter As New Font("Microsoft Sans Serif", 15)
 
@@ -320,12 +320,12 @@ Public Class FrmEffettoCorrosioneGrafico
         End With
 
         Try
-            ClsPrintPreviewDialogSelectPrinter.Document = StampaDocumento
-            ClsPrintPreviewDialogSelectPrinter.ShowDialog()
+            DlgStampaSelezionaStampante.Document = StampaDocumento
+            DlgStampaSelezionaStampante.ShowDialog()
         Catch exc As Exception
             MostraErrore(exc, "Stampa Effetto corrosione")
         Finally
-            ClsPrintPreviewDialogSelectPrinter.Dispose()
+            DlgStampaSelezionaStampante.Dispose()
             prevDlg.Dispose()
             fontPrinter.Dispose()
         End Try

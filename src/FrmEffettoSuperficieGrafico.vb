@@ -150,11 +150,11 @@ Public Class FrmEffettoSuperficieGrafico
 
     Public Sub DisegnaGrafico(ByRef e As Graphics)
         Dim CarattereAxis As Font
-        Dim CarattereFuture As Font
+        Dim CarattereTitoli As Font
         Dim CarattereLegenda As Font
 
         Dim PennaLinea As Pen
-        Dim LineaVelInderrogata As Pen
+        Dim PennaGriglia As Pen
         Dim LineaDef_s As Pen
         Dim LineaDef_2 As Pen
 
@@ -178,14 +178,14 @@ Public Class FrmEffettoSuperficieGrafico
         Dim YMinDati As Single, YMaxDati As Single
 
         CarattereAxis = New Font("Arial", 9)
-        CarattereFuture = New Font("Arial", 10, FontStyle.Italic)
+        CarattereTitoli = New Font("Arial", 10, FontStyle.Italic)
         CarattereLegenda = New Font("Arial", 5)
 
         PennaLinea = New Pen(System.Drawing.Color.Blue, 2)
         PennaLinea.Width = 2
 
-        LineaVelInderrogata = New Pen(System.Drawing.Color.Red, 0)
-        LineaVelInderrogata.Width = 0.2
+        PennaGriglia = New Pen(System.Drawing.Color.Red, 0)
+        PennaGriglia.Width = 0.2
 
         LineaDef_s_esercizio = New Pen(System.Drawing.Color.Orange, 0)
         LineaDef_s_esercizio.Width = 2
@@ -245,9 +245,9 @@ Public Class FrmEffettoSuperficieGrafico
             .DrawRectangle(System.Drawing.Pens.Green, rettangolo)
 
 
-            Dim Giorno As Integer
+            Dim Indice As Integer
             Dim ValoreXCor As Single
-            Dim GiornoCorrente As Single
+            Dim ValoreCorrente As Single
             '-----DISEGNO RETTE VERTICALI E ORIZZONTALI
 
             Dim XCor1 As Single, YCor1 As Single
@@ -255,9 +255,9 @@ Public Class FrmEffettoSuperficieGrafico
             Dim PuntoSrc(1) As System.Drawing.Point
 
             ' The first and last grid lines are skipped because the frame already draws them.
-            For Giorno = 1 To PuntiAsseX.Count - 1 - 1
-                GiornoCorrente = PuntiAsseX(Giorno)
-                XCor1 = Xcor(GiornoCorrente)
+            For Indice = 1 To PuntiAsseX.Count - 1 - 1
+                ValoreCorrente = PuntiAsseX(Indice)
+                XCor1 = Xcor(ValoreCorrente)
                 YCor1 = Ycor(PuntiAsseY.Min)
 
                 XCor2 = XCor1
@@ -267,14 +267,14 @@ Public Class FrmEffettoSuperficieGrafico
                 PuntoSrc(0) = New System.Drawing.Point(XCor1, YCor1)
                 PuntoSrc(1) = New System.Drawing.Point(XCor2, YCor2)
 
-                .DrawLine(LineaVelInderrogata, PuntoSrc(0), PuntoSrc(1))
+                .DrawLine(PennaGriglia, PuntoSrc(0), PuntoSrc(1))
 
             Next
 
             For Valore = 1 To PuntiAsseY.Count - 1 - 1
-                GiornoCorrente = PuntiAsseY(Valore)
+                ValoreCorrente = PuntiAsseY(Valore)
                 XCor1 = Xcor(PuntiAsseX.Min)
-                YCor1 = Ycor(GiornoCorrente)
+                YCor1 = Ycor(ValoreCorrente)
 
                 XCor2 = Xcor(PuntiAsseX.Max)
 
@@ -283,7 +283,7 @@ Public Class FrmEffettoSuperficieGrafico
                 PuntoSrc(0) = New System.Drawing.Point(XCor1, YCor1)
                 PuntoSrc(1) = New System.Drawing.Point(XCor2, YCor2)
 
-                .DrawLine(LineaVelInderrogata, PuntoSrc(0), PuntoSrc(1))
+                .DrawLine(PennaGriglia, PuntoSrc(0), PuntoSrc(1))
 
 
             Next
@@ -297,19 +297,19 @@ Public Class FrmEffettoSuperficieGrafico
             ' read.
             RugositaCerca = Val(Replace(MTxtParametro.Text, ",", "."))
 
-            For Giorno = 0 To ParametroY.Count - 1
+            For Indice = 0 To ParametroY.Count - 1
 
                 ReDim p(PuntiAsseX.Count - 1)
-                GiornoCorrente = ParametroY(Giorno)
+                ValoreCorrente = ParametroY(Indice)
 
                 For I = 0 To PuntiAsseX.Count - 1
                     ValoreXCor = PuntiAsseX(I)
                     p(I).X = Xcor(ValoreXCor)
-                    p(I).Y = Ycor(C_r(ValoreXCor, GiornoCorrente))
+                    p(I).Y = Ycor(C_r(ValoreXCor, ValoreCorrente))
                 Next
                 ' This is an exact match against ParametroY. A typed value between two finishes
                 ' highlights no curve but still gets a marker.
-                If GiornoCorrente = RugositaCerca Then
+                If ValoreCorrente = RugositaCerca Then
                     .DrawCurve(LineaDef_2, p)
                 Else
                     ' DrawCurve fits a spline through the 13 sampled strengths, so between samples
@@ -365,8 +365,8 @@ Public Class FrmEffettoSuperficieGrafico
             RtFScalaString.Y = 9
             RtFScalaString.Width = 35
 
-            For Giorno = 0 To PuntiAsseX.Count - 1
-                ValoreXCor = PuntiAsseX(Giorno)
+            For Indice = 0 To PuntiAsseX.Count - 1
+                ValoreXCor = PuntiAsseX(Indice)
                 ' The label is right-aligned in a 35 px box that starts 15 px left of the tick.
                 RtFScalaString.X = Xcor(ValoreXCor) - 15
                 .DrawString(ValoreXCor.ToString, CarattereAxis, Brushes.Black, RtFScalaString, SFScala)
@@ -375,8 +375,8 @@ Public Class FrmEffettoSuperficieGrafico
             RtFScalaString.X = -30
             RtFScalaString.Width = 30
 
-            For Giorno = 0 To PuntiAsseY.Count - 1
-                ValoreXCor = PuntiAsseY(Giorno)
+            For Indice = 0 To PuntiAsseY.Count - 1
+                ValoreXCor = PuntiAsseY(Indice)
                 ' Y was flipped back before drawing the labels, so the text position is the
                 ' negative of Ycor; the -5 shifts it up onto the grid line.
                 RtFScalaString.Y = 0 - Ycor(ValoreXCor) - 5
@@ -387,14 +387,14 @@ Public Class FrmEffettoSuperficieGrafico
             RtFScalaString.X = Xcor(PuntiAsseX.Max * 0.9)
             RtFScalaString.Y = 25
             RtFScalaString.Width = 30
-            .DrawString("Rm", CarattereFuture, Brushes.Black, RtFScalaString, SFScala)
+            .DrawString("Rm", CarattereTitoli, Brushes.Black, RtFScalaString, SFScala)
 
             RtFScalaString.Y = 0 - Ycor(PuntiAsseY.Max * 0.96)
             RtFScalaString.X = -40
             RtFScalaString.Width = 30
 
-            .DrawString("Cr", CarattereFuture, Brushes.Black, RtFScalaString, SFScala)
-            For Each Risorsa As IDisposable In New IDisposable() {CarattereAxis, CarattereFuture, CarattereLegenda, PennaLinea, LineaVelInderrogata, LineaDef_s, LineaDef_2, LineaDef_s_esercizio, LineaDef_2_esercizio, LineaDef_2_ritorno, SFScala}
+            .DrawString("Cr", CarattereTitoli, Brushes.Black, RtFScalaString, SFScala)
+            For Each Risorsa As IDisposable In New IDisposable() {CarattereAxis, CarattereTitoli, CarattereLegenda, PennaLinea, PennaGriglia, LineaDef_s, LineaDef_2, LineaDef_s_esercizio, LineaDef_2_esercizio, LineaDef_2_ritorno, SFScala}
                 Risorsa.Dispose()
             Next
 
