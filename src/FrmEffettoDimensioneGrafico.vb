@@ -75,7 +75,7 @@ Public Class FrmEffettoDimensioneGrafico
                 Exit Sub
             End If
         End If
-        Valore = CSng(Val(ValoreParametro))
+        Valore = Val(ValoreParametro)
 
         ' Assumes the filtered rows come in ascending ValoreParametro order. The loop keeps the
         ' last row below Valore and stops at the first row above it.
@@ -126,7 +126,7 @@ Public Class FrmEffettoDimensioneGrafico
             End If
         End If
         'Valore contiene il parametro del grafico
-        Valore = CSng(Val(ValoreParametro))
+        Valore = Val(ValoreParametro)
         'ValoreCorrente contiene il valore dall'archivio
         For Each RowDati In Me.BdsEffettoDatiNumerici.List
             ValoreCorrente = RowDati.Item("DatiFattore")

@@ -116,7 +116,7 @@ Public Class FrmScegliMateriale
         Dim numpunti As Integer, valore As Integer
         ' PuntiAsseY has one slot more than the step count, so both ends are included. TensMin 100
         ' and TensMax 900 give 9 points, from 100 to 900.
-        For numpunti = 0 To CInt(PuntiAsseY.Count - 1)
+        For numpunti = 0 To PuntiAsseY.Count - 1
             valore = TensMin + numpunti * 100
             PuntiAsseY(numpunti) = valore
         Next
@@ -147,10 +147,10 @@ Public Class FrmScegliMateriale
             ' of 500 gives rows for 0 to 300.
             rowD = DsMat.DatiCurveWohler.NewRow
 
-            rowD("TensRottura") = CSng(tensrottura)
-            rowD("TensMedia") = CSng(Tensione)
+            rowD("TensRottura") = tensrottura
+            rowD("TensMedia") = Tensione
 
-            LimiteFatica = CSng(LimiteFaticaGoodmann(tensrottura, tensLimiteFatica, CSng(Tensione)))
+            LimiteFatica = LimiteFaticaGoodmann(tensrottura, tensLimiteFatica, Tensione)
             rowD("TensAmpiezzafatica") = LimiteFatica
 
 

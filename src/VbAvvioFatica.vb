@@ -133,7 +133,7 @@ Module VbAvvioFatica
       rwN = DsMateriali.Tables("DatiMesi").NewRow
       rwN("NumeroMese") = Rig
       If Rig < 13 Then
-        ValoreSTRConvOrMese = MonthName(Rig, False).ToString
+        ValoreSTRConvOrMese = MonthName(Rig, False)
         rwN("NomeMese") = StrConv(ValoreSTRConvOrMese, VbStrConv.ProperCase)
         rwN("TipoCalcolo") = "M"
       ElseIf Rig = 13 Then
