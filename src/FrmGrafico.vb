@@ -885,8 +885,6 @@ Public Class FrmGrafico
     ''' </summary>
     Private Function Ncor(ByVal XCorrente As Integer) As Single
         '
-        Dim Temp As Single
-
         Dim Xc As Single
         '
         Dim XMinGrafico As Single = PuntiAsseX.Min
@@ -901,14 +899,13 @@ Public Class FrmGrafico
         End If
 
         Try
-            Temp = XMinGrafico + ((XMaxGrafico - XMinGrafico) * (Xc - VbAvvioFatica.XGMin) / (VbAvvioFatica.XGMax - VbAvvioFatica.XGMin))
+            Ncor = XMinGrafico + ((XMaxGrafico - XMinGrafico) * (Xc - VbAvvioFatica.XGMin) / (VbAvvioFatica.XGMax - VbAvvioFatica.XGMin))
         Catch ex As Exception
             VbAvvioFatica.MostraErrore(ex, "")
             Ncor = 0
             Exit Function
         End Try
 
-        Ncor = Temp             'Passa alla funzione il parametro
         '
     End Function
     ''' <summary>
