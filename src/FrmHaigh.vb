@@ -337,9 +337,9 @@ Public Class FrmHaigh
         Dim Xe1 As Single = sigmaR0 * (sigmaSnerv0 - sigmaF0) / (sigmaR0 - sigmaF0)
         Dim Ye1 As Single = sigmaR0 * (sigmaSnerv0 - sigmaF0Rid) / (sigmaR0 - sigmaF0Rid)
 
-        Dim sigmaF0dash As Single = sigmaR * 0.52 / 0.84
-        Dim sigmaSnerv0RID As Single = sigmaSnerv * 0.52 / 0.84
-        Dim sigmaF0RIDdash As Single = sigmaF * 0.52 / 0.84
+        Dim sigmaR0Tor As Single = sigmaR * 0.52 / 0.84
+        Dim sigmaSnerv0Tor As Single = sigmaSnerv * 0.52 / 0.84
+        Dim sigmaF0Tor As Single = sigmaF * 0.52 / 0.84
 
         '  calcolo coordinate del punto A:INTERSEZ ZONA ERRORE CON CURVA LIMITE
         ' prolungamento linea snervamento 
