@@ -331,7 +331,7 @@ Public Class FrmGoodmann
         Dim GradSicurezza, TensMedE, TensMaxE, TFlessRottRidDataE As Single
         Dim TFlessRottDataE, TTorsAlterRidDataE, SFlessRotRidDataE, TorsAlterRidDataE As Single
         Dim SFlessRotRidData As Single
-        Dim TorsAlterRidData As Single
+        Dim LimFatRif As Single
         Dim TensRifRottura As Single
         Dim tensrif As Single
         Dim Stato As Integer
@@ -510,26 +510,26 @@ Public Class FrmGoodmann
         If OpzTraCom.Checked Then
             TensRifRottura = TensRottura
             tensrif = TensSnerv
-            TorsAlterRidData = LimFatica
+            LimFatRif = LimFatica
 
         ElseIf OpzFleRot.Checked Then
             TensRifRottura = TFlessRotData
             tensrif = TSnervData
-            TorsAlterRidData = LimFatData
+            LimFatRif = LimFatData
 
         Else
             TensRifRottura = TTorsAlterData
             tensrif = TSnervTorData
-            TorsAlterRidData = LimFatTorData
+            LimFatRif = LimFatTorData
         End If
         ' The fatigue limit is reduced only when the Effettivo box is both enabled and checked.
         If CKGradoSicurezzaEffettivo.Enabled Then
             If CKGradoSicurezzaEffettivo.Checked Then
-                TorsAlterRidData = TorsAlterRidData * FattoreRiduzione
+                LimFatRif = LimFatRif * FattoreRiduzione
             End If
         End If
 
-        GradSicurezza = F_GradoSicurezza(TensRifRottura, tensrif, TorsAlterRidData, TensMed, TensMax, TensMedd, TensMaxd, Stato)
+        GradSicurezza = F_GradoSicurezza(TensRifRottura, tensrif, LimFatRif, TensMed, TensMax, TensMedd, TensMaxd, Stato)
 
         ' Draws limit point E and its mirror on the lower line, each joined to the origin. A
         ' result of -1 clears the three labels.
@@ -556,7 +556,7 @@ Public Class FrmGoodmann
         If CkMedesimoGadoSicurezza.Checked And Not (TensMed = 0) And GradSicurezza > 0 Then
             tensrif = tensrif / GradSicurezza
             Dim PendeA, IncarA, PendeE, IncarE, PendeC As Single
-            PendeA = (TensRifRottura - TorsAlterRidData) / TensRifRottura
+            PendeA = (TensRifRottura - LimFatRif) / TensRifRottura
             IncarA = (TensMax - TensMed * PendeA)
             PendeE = (tensrif - IncarA) / PendeA
             PendeC = (TensMin - -IncarA) / TensMed
