@@ -903,7 +903,6 @@ Public Class FrmGrafico
         Catch ex As Exception
             VbAvvioFatica.MostraErrore(ex, "")
             Ncor = 0
-            Exit Function
         End Try
 
         '
